@@ -1,0 +1,54 @@
+Partial Class frmFENBETRAMain
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents DockSite2 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite1 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents PanelDockContainer1 As DevComponents.DotNetBar.PanelDockContainer
+    Friend WithEvents DockContainerItem1 As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents DockSite3 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite4 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite5 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite6 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite7 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite8 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DotNetBarManager1 As DevComponents.DotNetBar.DotNetBarManager
+    Friend WithEvents Splitter6 As System.Windows.Forms.Splitter
+    Friend WithEvents ExplorerBar1 As DevComponents.DotNetBar.ExplorerBar
+    Friend WithEvents ExplorerBarGroupItem1 As DevComponents.DotNetBar.ExplorerBarGroupItem
+    Friend WithEvents cmdCodeEnrollment As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdCodePrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExplorerBarGroupItem2 As DevComponents.DotNetBar.ExplorerBarGroupItem
+    Friend WithEvents cmdDayPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdPatient As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdDaySum As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdDayInOut As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdMonth As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdPatient2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExplorerBarGroupItem3 As DevComponents.DotNetBar.ExplorerBarGroupItem
+    Friend WithEvents cmdCodeTong As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExplorerBarGroupItem4 As DevComponents.DotNetBar.ExplorerBarGroupItem
+    Friend WithEvents cmdCodeConv As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents dtiYmd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ctmb As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents btn집단처리 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdGroup As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn줄삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnLineDel As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents txtSbirth As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSibYmd As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSsuname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSbs As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtScode As DevComponents.DotNetBar.Controls.TextBoxX
+End Class

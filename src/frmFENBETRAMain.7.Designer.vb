@@ -1,0 +1,59 @@
+Partial Class frmFENBETRAMain
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents sprData As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprData_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprData_Sheet2 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprData_Sheet3 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter3 As System.Windows.Forms.Splitter
+    Friend WithEvents tabGroup As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtBirthday As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSuName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtTel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtChart As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents optIb As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents optTe As System.Windows.Forms.RadioButton
+    Friend WithEvents txtSexAge As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtBs As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtIbYmd As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sprGroup As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprGroup_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents Splitter4 As System.Windows.Forms.Splitter
+    Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents grbChamgo As System.Windows.Forms.GroupBox
+    Friend WithEvents sprChamgo As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprChamgo_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter7 As System.Windows.Forms.Splitter
+    Friend WithEvents txtChamgo As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Splitter5 As System.Windows.Forms.Splitter
+    Friend WithEvents IbKumPanel As DevComponents.DotNetBar.ExpandablePanel
+    Friend WithEvents IbKumSheet As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents SheetView1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmdIbKum As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents JikupPanel As DevComponents.DotNetBar.ExpandablePanel
+    Friend WithEvents EntrySheet As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents spr_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelEx4 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtCsum As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtDsum As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtFjango As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtAllSum As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents stabSearch As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel6 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents DropDownSpread As FarPoint.Win.Spread.FpSpread
+
+End Class
