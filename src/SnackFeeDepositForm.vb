@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspVarSetup
+Imports pelnodexModCommon
+Imports pelnodexVarSetup
 
 Public Class SnackFeeDepositForm
     Friend _depositRecord As modFENBETRA.gcjRecord
@@ -68,7 +68,7 @@ Public Class SnackFeeDepositForm
         txtCheroriUser.Text = CheoriUser
     End Sub
     Private Sub ComboSet(Gubun As String, Optional inGubun As String = "")
-        Dim clsG As Object = DllReflection("cspKicho.dll", "clsKicho")
+        Dim clsG As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
         Dim CsRec101 As clsVarSetup.userRecord = Nothing
         Dim Query As String = ""
         Dim Dr As DataTable
@@ -282,7 +282,7 @@ Public Class SnackFeeDepositForm
     ''' selected.
     ''' </summary>
     Private Sub DepositHeaderLabel_Click(sender As Object, e As EventArgs) Handles DepositHeaderLabel.Click
-        Dim clsG As Object = DllReflection("cspKicho.dll", "clsKicho")
+        Dim clsG As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
         Dim CsRec101 As clsVarSetup.userRecord = Nothing
         CsRec101.ID = CurrentUser.ID
         If Not authReadFromID(CsRec101, "기타코드등록", True) Then Exit Sub

@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread.CellType
 Imports VB = Microsoft.VisualBasic
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Partial Public Class frmFENBETRAMain
     Inherits DevComponents.DotNetBar.OfficeForm
 

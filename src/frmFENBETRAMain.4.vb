@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports mimeVia.modFENBETRA
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 
 Partial Public Class frmFENBETRAMain
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -129,7 +129,7 @@ Partial Public Class frmFENBETRAMain
                 Select Case ActiveSheet
                     Case 0
                         SQL = ItQuery(Gubun, Code)
-                        tmpTable = My_SELECT(cspModCommon.modCommon.myCon, SQL, WSREC.DBDir)
+                        tmpTable = My_SELECT(pelnodexModCommon.modCommon.myCon, SQL, WSREC.DBDir)
 
                         ' The sheet is cleared before the empty check so an empty result leaves no
                         ' stale rows.
@@ -188,7 +188,7 @@ Partial Public Class frmFENBETRAMain
 
                         WD = SetWardStation_Dictionary()
                         SQL = ItQuery(Gubun, Code, , True)
-                        tmpTable = My_SELECT(cspModCommon.modCommon.myCon, SQL, WSREC.DBDir)
+                        tmpTable = My_SELECT(pelnodexModCommon.modCommon.myCon, SQL, WSREC.DBDir)
 
                         .RowCount = 0
                         If tmpTable.Rows.Count = 0 Then
@@ -304,7 +304,7 @@ Partial Public Class frmFENBETRAMain
                         ' colour banding; within a chart, type '2' comes before '1'.
                         SQL += " ORDER BY gcjm_chart, gcjm_gubun DESC, gcjm_indate ASC "
 
-                        tmpTable = My_SELECT(cspModCommon.modCommon.myCon, SQL, WSREC.DBDir)
+                        tmpTable = My_SELECT(pelnodexModCommon.modCommon.myCon, SQL, WSREC.DBDir)
 
                         If tmpTable.Rows.Count > 0 Then
                             .RowCount = tmpTable.Rows.Count
@@ -414,7 +414,7 @@ Partial Public Class frmFENBETRAMain
         ' result.
         SQL = " SELECT gcjm_chart, gcjm_ymd FROM gcjm WHERE gcjm_ymd = '" & SqlText(Ymd) & "' AND gcjm_dc <> '1' GROUP BY gcjm_chart, gcjm_ymd ORDER BY NULL"
 
-        PayChk = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, SQL, WSREC.DBDir)
+        PayChk = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, SQL, WSREC.DBDir)
     End Function
 
     Private Sub sprData_KeyPress(sender As Object, e As KeyPressEventArgs) Handles sprData.KeyPress

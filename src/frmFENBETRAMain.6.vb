@@ -1,5 +1,5 @@
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 Imports FarPoint.Win.Spread
 Imports DevComponents.DotNetBar
 Imports cspDrawPrint

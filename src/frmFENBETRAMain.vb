@@ -1,6 +1,6 @@
-Imports cspModCommon.CommonModule
-Imports cspModComSpread.CommonSpread
-Imports cspModComSpread.cComboClass
+Imports pelnodexModCommon.CommonModule
+Imports pelnodexModComSpread.CommonSpread
+Imports pelnodexModComSpread.cComboClass
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports DevComponents.Editors

@@ -2,8 +2,8 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win
 Imports FarPoint.Win.Spread.CellType
 Imports DevComponents.DotNetBar
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 
 Public Class frmPatientIbChulPrt
     Private Sub frm환자별입출금내역_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -391,7 +391,7 @@ ExitSub:
     Private Sub cmdSeek_Click(sender As Object, e As EventArgs) Handles cmdSeek.Click
         Dim SQL As Object, Result As String = ""
 
-        SQL = DllReflection("cspSeek.dll", "clsSeek")
+        SQL = DllReflection("pelnodexSeek.dll", "clsSeek")
         SQL.InjukSearch(WSREC, myCon, "", Result)
         ' Result holds the chart in its first eight characters and the name from the eleventh
         ' character on.

@@ -1,12 +1,12 @@
 Imports FarPoint.Win.Spread.Model
 Imports FarPoint.Win.Spread
 
-Imports cspModCommon
-Imports cspModCommon.clsIt
-Imports cspModCommon.modCommon
-Imports cspModCommon.csCombo
-Imports cspModComSpread.modComSpread
-Imports cspModComSpread.clsSpreadPrint
+Imports pelnodexModCommon
+Imports pelnodexModCommon.clsIt
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon.csCombo
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModComSpread.clsSpreadPrint
 
 Public Class frm현재잔고조회
 
@@ -138,8 +138,8 @@ Public Class frm현재잔고조회
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Dim sTitleFont As String = cspModComSpread.clsSpreadPrint.TitleFont
-        Dim sHeaderFont As String = cspModComSpread.clsSpreadPrint.HeaderFont
+        Dim sTitleFont As String = pelnodexModComSpread.clsSpreadPrint.TitleFont
+        Dim sHeaderFont As String = pelnodexModComSpread.clsSpreadPrint.HeaderFont
 
         Dim sTitle As String = String.Format("/c{0}현재잔고조회 /n /n", sTitleFont)
         Dim sHead As String = String.Format("/c{0}기준일자 : {1}/r{2}#page:/p", sHeaderFont, dtiYmd.Value.ToString("yyyy-MM-dd"), sHeaderFont)
