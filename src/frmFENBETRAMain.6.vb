@@ -432,7 +432,7 @@ Partial Public Class frmFENBETRAMain
 
 
             Else
-                SprSort(sender, e)
+                SpreadSort(sender, e)
             End If
         End If
         If e.Button = System.Windows.Forms.MouseButtons.Right And e.ColumnHeader = True Then

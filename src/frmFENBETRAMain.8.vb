@@ -353,14 +353,14 @@ Partial Public Class frmFENBETRAMain
 
         GcjR.Gubun = "2"
         modFENBETRA.GcjNumSeek(GcjR.Ymd, GcjR.Gubun, GcjR.Chart, GcjR.Num)
-        modFENBETRA.Gcj_Update_Query(GcjR, Delete:=True, DeleteAll:=DeleteAll)
+        modFENBETRA.Gcj_Update_Query(GcjR, False, Delete:=True, OnlyChart:=DeleteAll)
         modFENBETRA.Gcjm_Update_Query(GcjR, False, DeleteAll)
 
         ' Num is cleared so the kind "2" number is not used when seeking kind "1".
         GcjR.Num = ""
         GcjR.Gubun = "1"
         modFENBETRA.GcjNumSeek(GcjR.Ymd, GcjR.Gubun, GcjR.Chart, GcjR.Num)
-        modFENBETRA.Gcj_Update_Query(GcjR, Delete:=True, DeleteAll:=DeleteAll)
+        modFENBETRA.Gcj_Update_Query(GcjR, False, Delete:=True, OnlyChart:=DeleteAll)
         modFENBETRA.Gcjm_Update_Query(GcjR, False, DeleteAll)
 
         ' Formatting and converting back drops the time part of the picked date.
@@ -413,12 +413,15 @@ Partial Public Class frmFENBETRAMain
 
     Private Sub SprDataTooltip(ChartCol As Integer, SunameCol As Integer, SheetIndex As Integer, e As FarPoint.Win.Spread.TextTipFetchEventArgs)
         Dim sSheet As FarPoint.Win.Spread.SheetView = sprData.Sheets(SheetIndex)
+        If e.Row < 0 OrElse e.Row >= sSheet.RowCount Then Exit Sub
+        e.TipText = sSheet.Cells(e.Row, ChartCol).Text & " " & sSheet.Cells(e.Row, SunameCol).Text
+        e.ShowTip = True
     End Sub
 
     Private Sub cmdCodeEnrollment_Click(sender As Object, e As EventArgs) Handles cmdCodeEnrollment.Click
         Dim NewForm = New frmFENBETRACodeEnrollment
         ' The form is shown only when no open one was activated.
-        If FormActing("frm간식코드등록", True) = False Then
+        If FormActing("frmFENBETRACodeEnrollment", True) = False Then
             NewForm.Show()
         End If
         NewForm = Nothing
@@ -504,6 +507,54 @@ Partial Public Class frmFENBETRAMain
         If FormActing("frmPatientIbChulPrt", True) = False Then
             NewForm.Show()
         End If
+    End Sub
+
+    Private Sub btn현재잔고조회_Click(sender As Object, e As EventArgs) Handles btn현재잔고조회.Click
+        Dim NewForm = New frm현재잔고조회()
+        If FormActing("frm현재잔고조회", True) = False Then
+            NewForm.Show()
+        End If
+    End Sub
+
+    Private Sub btnLineDel_Click(sender As Object, e As EventArgs) Handles btnLineDel.Click
+        With sprGroup.ActiveSheet
+            If .RowCount = 0 Then Exit Sub
+            .RemoveRows(.ActiveRowIndex, 1)
+        End With
+    End Sub
+
+    Private Sub btnLineAllDel_Click(sender As Object, e As EventArgs) Handles btnLineAllDel.Click
+        sprGroup.ActiveSheet.RowCount = 0
+    End Sub
+
+    ''' <summary>
+    ''' 화면저장 keeps the window's size and position and the past-history setting; SettingLoad puts
+    ''' them back when the form is made, and 화면초기화 returns to the designer's layout.
+    ''' </summary>
+    Private Sub btn화면저장_Click(sender As Object, e As EventArgs) Handles btn화면저장.Click
+        My.Settings.MainBounds = Me.Bounds
+        My.Settings.MainMaximized = (Me.WindowState = FormWindowState.Maximized)
+        My.Settings.PastHistoryRepeat = chk과거력설정.Checked
+        My.Settings.Save()
+    End Sub
+
+    Private Sub btn화면초기화_Click(sender As Object, e As EventArgs) Handles btn화면초기화.Click
+        My.Settings.MainBounds = Rectangle.Empty
+        My.Settings.MainMaximized = False
+        My.Settings.PastHistoryRepeat = False
+        My.Settings.Save()
+        Me.WindowState = FormWindowState.Normal
+        Me.Bounds = DesignerBounds
+        chk과거력설정.Checked = False
+    End Sub
+
+    Private DesignerBounds As Rectangle
+
+    Private Sub SettingLoad()
+        DesignerBounds = Me.Bounds
+        If My.Settings.MainBounds.IsEmpty = False Then Me.Bounds = My.Settings.MainBounds
+        If My.Settings.MainMaximized Then Me.WindowState = FormWindowState.Maximized
+        chk과거력설정.Checked = My.Settings.PastHistoryRepeat
     End Sub
 
     Private Sub cmdCodeConv_Click(sender As Object, e As EventArgs) Handles cmdCodeConv.Click

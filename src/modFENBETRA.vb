@@ -107,6 +107,22 @@ Module modFENBETRA
     End Structure
 
     Sub Main()
+        Application.EnableVisualStyles()
+        ' The database settings and the user come from the program's settings; a first argument
+        ' names another user.
+        myCon = New MySqlConnection(My.Settings.DBConnection)
+        WSREC.DBDir = myCon.Database
+        Dim Args() As String = Environment.GetCommandLineArgs()
+        If UserLogin(If(Args.Length > 1, Args(1), My.Settings.UserID), CurrentUser) = False Then Exit Sub
+        BaseListR.Load()
+        If gcj_indate_Exist() = 1 AndAlso ConvCheck() = False Then
+            For Each Index As Integer In {0, 1}
+                Dim Conv As New frmFENBETRAConv
+                Conv.ConvIndex = Index
+                Conv.ShowDialog()
+            Next
+        End If
+        Application.Run(New frmFENBETRAMain)
     End Sub
 
     ''' <summary>
