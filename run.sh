@@ -17,9 +17,12 @@ load() { # database
     cat db/*.sql | mysql "$1"
   fi
 }
-mysql -e "CREATE USER IF NOT EXISTS 'gansik'@'localhost' IDENTIFIED BY 'gansik';
+# The conversion (J2) keeps its backup of gcj in the database test.
+mysql -e "CREATE DATABASE IF NOT EXISTS test CHARACTER SET utf8mb4;
+          CREATE USER IF NOT EXISTS 'gansik'@'localhost' IDENTIFIED BY 'gansik';
           CREATE USER IF NOT EXISTS 'gansik'@'127.0.0.1' IDENTIFIED BY 'gansik';
-          GRANT ALL ON \`gansik%\`.* TO 'gansik'@'localhost'; GRANT ALL ON \`gansik%\`.* TO 'gansik'@'127.0.0.1';"
+          GRANT ALL ON \`gansik%\`.* TO 'gansik'@'localhost'; GRANT ALL ON \`gansik%\`.* TO 'gansik'@'127.0.0.1';
+          GRANT ALL ON test.* TO 'gansik'@'localhost'; GRANT ALL ON test.* TO 'gansik'@'127.0.0.1';"
 lpstat -r 2>/dev/null | grep -q "is running" || service cups start >/dev/null
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_noopt.ppd 2>/dev/null
 lpadmin -d PDF

@@ -483,7 +483,7 @@ Public Class frmFENBETRACodeStats
         Dim ColWidth() As Integer
         Dim i As Integer
 
-        set_PrtWidth(sprList, True)
+        PrtWidth(sprList) = True
 
         ' Printing widths, with the name column at 240 instead of 200 on screen. They stay on the
         ' sheet after printing.

@@ -13,8 +13,6 @@ Partial Class frmFENBETRAMain
         Dim ComplexBorder1 As FarPoint.Win.ComplexBorder = New FarPoint.Win.ComplexBorder(New FarPoint.Win.ComplexBorderSide(FarPoint.Win.ComplexBorderSideStyle.None), New FarPoint.Win.ComplexBorderSide(FarPoint.Win.ComplexBorderSideStyle.None), New FarPoint.Win.ComplexBorderSide(CType(6, FarPoint.Win.ComplexBorderSideStyle)), New FarPoint.Win.ComplexBorderSide(FarPoint.Win.ComplexBorderSideStyle.None), New FarPoint.Win.ComplexBorderSide(FarPoint.Win.ComplexBorderSideStyle.None), False, False)
         Dim EnhancedFocusIndicatorRenderer1 As FarPoint.Win.Spread.EnhancedFocusIndicatorRenderer = New FarPoint.Win.Spread.EnhancedFocusIndicatorRenderer()
         Dim EnhancedScrollBarRenderer1 As FarPoint.Win.Spread.EnhancedScrollBarRenderer = New FarPoint.Win.Spread.EnhancedScrollBarRenderer()
-        Me.sprMain1010.SuspendLayout
-        CType(Me.sprMain1010_Sheet1,System.ComponentModel.ISupportInitialize).BeginInit
         Me.PanelEx2.SuspendLayout
         CType(Me.stabSearch,System.ComponentModel.ISupportInitialize).BeginInit
         Me.stabSearch.SuspendLayout
@@ -693,8 +691,6 @@ Partial Class frmFENBETRAMain
         Me.sprCal.Location = New System.Drawing.Point(0, 30)
         Me.sprCal.Name = "sprCal"
         Me.sprCal.RetainSelectionBlock = false
-        Me.sprMain1010.ResumeLayout(false)
-        CType(Me.sprMain1010_Sheet1,System.ComponentModel.ISupportInitialize).EndInit
         Me.PanelEx2.ResumeLayout(false)
         CType(Me.stabSearch,System.ComponentModel.ISupportInitialize).EndInit
         Me.stabSearch.ResumeLayout(false)

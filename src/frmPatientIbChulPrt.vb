@@ -346,7 +346,7 @@ ExitSub:
     Private Sub Print(Optional Preview As Boolean = False, Optional ShowPrtDialog As Boolean = False)
         Dim tPrtWidth() As Integer, tTitle As String, tSubTitle As String = ""
 
-        Call modComSpread.set_PrtWidth(sprList, True)
+        modComSpread.PrtWidth(sprList) = True
 
         ' One print width per sheet column, 14 in all. Keep this in step with ColumnCount.
         tPrtWidth = New Integer() {65, 75, 85, 85, 100, 60, 85, 85, 65, 85, 35, 85, 85, 100}

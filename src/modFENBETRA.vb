@@ -106,20 +106,19 @@ Module modFENBETRA
         Dim Sil As String
     End Structure
 
-    Sub Main()
+    Sub Main(ByVal Args() As String)
         Application.EnableVisualStyles()
         ' The database settings and the user come from the program's settings; a first argument
         ' names another user.
         myCon = New MySqlConnection(My.Settings.DBConnection)
         WSREC.DBDir = myCon.Database
-        Dim Args() As String = Environment.GetCommandLineArgs()
-        If UserLogin(If(Args.Length > 1, Args(1), My.Settings.UserID), CurrentUser) = False Then Exit Sub
+        If UserLogin(If(Args.Length > 0, Args(0), My.Settings.UserID), CurrentUser) = False Then Exit Sub
         BaseListR.Load()
         If gcj_indate_Exist() = 1 AndAlso ConvCheck() = False Then
+            ' The form is designed disabled, which ShowDialog refuses; it runs alone until it
+            ' closes itself.
             For Each Index As Integer In {0, 1}
-                Dim Conv As New frmFENBETRAConv
-                Conv.ConvIndex = Index
-                Conv.ShowDialog()
+                Application.Run(New frmFENBETRAConv With {.ConvIndex = Index})
             Next
         End If
         Application.Run(New frmFENBETRAMain)

@@ -1,0 +1,54 @@
+Imports pelnodexModCommon.modCommon
+
+''' <summary>J1 (the start, sign-in and the right "s") and J2 (old-data conversion at the start).</summary>
+Public Class StartTests
+    Inherits TestDb
+
+    ''' <summary>Runs Sub Main as the program does, closing the main form once it is up.</summary>
+    Private Function Start(User As String) As Boolean
+        Dim Shown As Boolean = False
+        Dim Watch As New Timer With {.Interval = 300, .Enabled = True}
+        AddHandler Watch.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of mimeVia.frmFENBETRAMain).ToList()
+                                       If f.Visible Then Shown = True : f.Close()
+                                   Next
+                               End Sub
+        mimeVia.My.Settings.DBConnection = myCon.ConnectionString
+        mimeVia.modFENBETRA.Main({User})
+        Watch.Dispose()
+        Return Shown
+    End Function
+
+    <Fact>
+    Public Sub J1_StartSignsInOpensMainAndLogsOut()
+        Exec("INSERT INTO gcjm (gcjm_ymd, gcjm_gubun, gcjm_num, gcjm_chart) VALUES ('20260301', '2', '1', '00000001')")
+        Assert.True(Start("admin"))
+        Assert.Equal("admin", mimeVia.modFENBETRA.CurrentUser.ID)
+        Dim Log = Rows("SELECT log_auto, log_out FROM pel_loginlog WHERE log_user = 'admin'")
+        Assert.Equal(1, Log.Rows.Count)
+        Assert.Equal(CLng(Log.Rows(0)(0)), CLng(mimeVia.modFENBETRA.CurrentUser.plogAuto))
+        Assert.False(IsDBNull(Log.Rows(0)(1)))
+    End Sub
+
+    <Fact>
+    Public Sub J1_UserWithoutRightOrUnknownIsRefused()
+        Exec("INSERT INTO gcjm (gcjm_ymd, gcjm_gubun, gcjm_num, gcjm_chart) VALUES ('20260301', '2', '1', '00000001')")
+        Assert.False(Start("guest"))
+        Assert.False(Start("nobody"))
+        Assert.Equal("0", Scalar("SELECT COUNT(*) FROM pel_loginlog WHERE log_user = 'nobody'"))
+    End Sub
+
+    <Fact>
+    Public Sub J2_StartConvertsOldRows()
+        Exec("INSERT INTO gcj (gcj_chart, gcj_ibymd, gcj_gubun, gcj_ymd, gcj_dup, gcj_code, gcj_myung, gcj_su, gcj_danga, gcj_kumak, gcj_suname, gcj_etc3, gcj_num) VALUES " &
+             "('00000001', '20260101', '2', '20260305', 1, '00000001', '초코파이', 2, 500, 1000, '김철수', '01', '')," &
+             "('00000001', '20260101', '2', '20260305', 2, '00000002', '우유', 1, 1200, 1200, '김철수', '02', '1')," &
+             "('00000002', '20260201', '1', '20260305', 1, '', '', 0, 0, 30000, '이영희', '', '')")
+        Assert.True(Start("admin"))
+        Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj WHERE gcj_indate = ''"))
+        Assert.Equal("3", Scalar("SELECT COUNT(*) FROM test.gcj_backup" & Format(Date.Now, "yyyyMMdd")))
+        Dim Heads = Rows("SELECT gcjm_chart, gcjm_gubun FROM gcjm ORDER BY gcjm_chart, gcjm_gubun")
+        Assert.Equal(2, Heads.Rows.Count)
+        Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj g LEFT JOIN gcjm m ON m.gcjm_ymd = g.gcj_ymd AND m.gcjm_gubun = g.gcj_gubun AND m.gcjm_num = g.gcj_num WHERE m.gcjm_chart IS NULL"))
+    End Sub
+End Class
