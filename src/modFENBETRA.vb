@@ -879,7 +879,7 @@ Module modFENBETRA
                 Sprinput = 0
                 Exit Function
             End If
-            Dim dv As DataView = ds.Tables(0).AsDataView
+            Dim dv As DataView = ds.Tables(0).DefaultView
             If Trim(Ymd) <> "" Then
 
                 dv.RowFilter = " (( gsm_symd <= '" & Ymd & "' AND gsm_eymd = '' )" &

@@ -264,18 +264,27 @@ Namespace DevComponents.DotNetBar
                 Return box
             End If
             Dim bi = TryCast(item, ButtonItem)
-            Dim link As New LinkLabel With {.Text = item.Text, .AutoSize = False, .Height = height, .Enabled = item.Enabled,
-                                            .TextAlign = ContentAlignment.MiddleLeft, .LinkBehavior = LinkBehavior.HoverUnderline,
-                                            .Cursor = If(item.Cursor, Cursors.Hand), .BackColor = Color.Transparent}
-            If bi IsNot Nothing AndAlso Not bi.ForeColor.IsEmpty Then link.LinkColor = bi.ForeColor
-            If bi IsNot Nothing AndAlso Not bi.HotForeColor.IsEmpty Then link.ActiveLinkColor = bi.HotForeColor
-            AddHandler link.LinkClicked, Sub()
-                                             If item.SubItems.Count > 0 Then
-                                                 ItemMenu.Build(item.SubItems).Show(link, New Point(0, link.Height))
-                                             Else
-                                                 item.RaiseClick()
-                                             End If
-                                         End Sub
+            Dim link As New Label With {.Text = item.Text, .AutoSize = False, .Height = height, .Enabled = item.Enabled,
+                                        .TextAlign = ContentAlignment.MiddleLeft, .Cursor = If(item.Cursor, Cursors.Hand),
+                                        .BackColor = Color.Transparent, .ForeColor = SystemColors.HotTrack}
+            If bi IsNot Nothing AndAlso Not bi.ForeColor.IsEmpty Then link.ForeColor = bi.ForeColor
+            Dim normal = link.ForeColor
+            Dim hot = If(bi IsNot Nothing AndAlso Not bi.HotForeColor.IsEmpty, bi.HotForeColor, normal)
+            AddHandler link.MouseEnter, Sub()
+                                            link.ForeColor = hot
+                                            link.Font = New Font(Font, FontStyle.Underline)
+                                        End Sub
+            AddHandler link.MouseLeave, Sub()
+                                            link.ForeColor = normal
+                                            link.Font = Font
+                                        End Sub
+            AddHandler link.Click, Sub()
+                                       If item.SubItems.Count > 0 Then
+                                           ItemMenu.Build(item.SubItems).Show(link, New Point(0, link.Height))
+                                       Else
+                                           item.RaiseClick()
+                                       End If
+                                   End Sub
             Return link
         End Function
 

@@ -1,4 +1,6 @@
-' Cell types of the stand-in grid: how a value is shown (Format), how typed text becomes a value (Parse),
+' Stand-in for the FarPoint Spread for Windows Forms grid (FarPoint.Win.Spread) with GrapeCity's InputMan text cell type:
+' a working grid model, control and cell types written from the calls in src/, not from the vendor's code.
+' This file: cell types of the stand-in grid: how a value is shown (Format), how typed text becomes a value (Parse),
 ' and which editor or click behaviour a cell has.
 Namespace FarPoint.Win.Spread.CellType
 

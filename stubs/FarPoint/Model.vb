@@ -1,6 +1,5 @@
-' Stand-in for the FarPoint Spread for Windows Forms grid (with GrapeCity's InputMan text cell type): a working grid model,
-' control and cell types written from the calls in src/, not from the vendor's code.
-' This file: the sheet model (sheets, cells, rows, columns, headers, spans, selections).
+' The sheet model of the stand-in grid: sheets, cells, rows, columns, headers, spans, selections. Values keep their type;
+' Text is the shown form given by the cell type; row and column styles apply to cells that do not set their own.
 Namespace FarPoint.Win.Spread
 
     Public Enum CellHorizontalAlignment
@@ -1340,4 +1339,13 @@ Namespace FarPoint.Win.Spread.Model
             Me.Row = row : Me.Column = column : Me.RowCount = rowCount : Me.ColumnCount = columnCount
         End Sub
     End Class
+End Namespace
+
+Namespace FarPoint.Win.Spread
+    ''' <summary>Whether a print shows the column or row headers.</summary>
+    Public Enum PrintHeader
+        Inherit
+        Show
+        Hide
+    End Enum
 End Namespace

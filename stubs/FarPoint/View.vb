@@ -514,7 +514,6 @@ Namespace FarPoint.Win.Spread
             Dim s = a.Sheet
             If a Is s.ColumnHeader.Area Then
                 If r <> a.RowCountI - 1 OrElse s.ColumnHeader.AutoText = HeaderAutoText.Blank Then Return ""
-                If s.ColumnHeader.AutoText = HeaderAutoText.Numbers AndAlso False Then Return CStr(c + 1)
                 Dim t = "", n = c + 1
                 While n > 0
                     t = ChrW(65 + (n - 1) Mod 26) & t

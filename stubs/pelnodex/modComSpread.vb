@@ -210,11 +210,11 @@ Namespace pelnodexModComSpread
         ''' showing the column and row headers unless their PrintHeader value is Hide, or previews it.
         ''' </summary>
         Public Sub SpreadPrint(Spread As FpSpread, SheetIndex As Integer, Title As String, Header As String, Preview As Boolean,
-                               ColumnHeader As Object, RowHeader As Object)
+                               ColumnHeader As PrintHeader, RowHeader As PrintHeader)
             Dim p As New clsSpreadPrint(Spread.Sheets(SheetIndex))
             p.FitWidth = PrtWidth(Spread)
-            p.ShowColumnHeader = (If(ColumnHeader, "").ToString() <> "Hide")
-            p.ShowRowHeader = (If(RowHeader, "").ToString() <> "Hide")
+            p.ShowColumnHeader = (ColumnHeader <> PrintHeader.Hide)
+            p.ShowRowHeader = (RowHeader <> PrintHeader.Hide)
             p.Header = Title & "/n" & Header
             p.Footer = "/c" & clsSpreadPrint.HeaderFont & "- /p / /pc -"
             p.Run(Spread.Sheets(SheetIndex).SheetName, False, Preview)

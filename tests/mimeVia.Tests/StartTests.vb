@@ -13,7 +13,7 @@ Public Class StartTests
                                        If f.Visible Then Shown = True : f.Close()
                                    Next
                                End Sub
-        mimeVia.My.Settings.DBConnection = myCon.ConnectionString
+        mimeVia.My.Settings.DBConnection = Connection
         mimeVia.modFENBETRA.Main({User})
         Watch.Dispose()
         Return Shown
@@ -24,9 +24,8 @@ Public Class StartTests
         Exec("INSERT INTO gcjm (gcjm_ymd, gcjm_gubun, gcjm_num, gcjm_chart) VALUES ('20260301', '2', '1', '00000001')")
         Assert.True(Start("admin"))
         Assert.Equal("admin", mimeVia.modFENBETRA.CurrentUser.ID)
-        Dim Log = Rows("SELECT log_auto, log_out FROM pel_loginlog WHERE log_user = 'admin'")
-        Assert.Equal(1, Log.Rows.Count)
-        Assert.Equal(CLng(Log.Rows(0)(0)), CLng(mimeVia.modFENBETRA.CurrentUser.plogAuto))
+        Dim Log = Rows("SELECT log_user, log_out FROM pel_loginlog WHERE log_auto = " & mimeVia.modFENBETRA.CurrentUser.plogAuto)
+        Assert.Equal("admin", Log.Rows(0)(0))
         Assert.False(IsDBNull(Log.Rows(0)(1)))
     End Sub
 

@@ -11,17 +11,16 @@ Imports pelnodexModCommon.modCommon
 Public MustInherit Class TestDb
     Implements IDisposable
 
+    Public Shared ReadOnly Connection As String = "server=127.0.0.1;port=3306;user id=gansik;password=gansik;charset=utf8mb4;SslMode=None;database=" &
+                                                  If(Environment.GetEnvironmentVariable("GANSIK_TEST_DB"), "gansik_test")
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared Answer As DialogResult = DialogResult.OK
     Private Shared WithEvents Closer As Timer
 
     Protected Sub New()
-        If myCon Is Nothing Then
-            Dim Database As String = If(Environment.GetEnvironmentVariable("GANSIK_TEST_DB"), "gansik_test")
-            myCon = New MySqlConnection("server=127.0.0.1;port=3306;user id=gansik;password=gansik;database=" & Database & ";charset=utf8mb4;SslMode=None")
-            WSREC.DBDir = myCon.Database
-            Closer = New Timer With {.Interval = 200, .Enabled = True}
-        End If
+        If Closer Is Nothing Then Closer = New Timer With {.Interval = 200, .Enabled = True}
+        myCon = New MySqlConnection(Connection)
+        WSREC.DBDir = myCon.Database
         For Each Table In {"gcj", "gcjm", "gsm", "kt", "it", "ich", "wj", "gh", "bsbase", "bsh", "pel_pstatus", "pel_loginlog"}
             Exec("TRUNCATE TABLE " & Table)
         Next
