@@ -348,7 +348,8 @@ Namespace DevComponents.DotNetBar.Controls
                 Return MyBase.Value
             End Get
             Set(v As Integer)
-                MyBase.Value = v
+                ' Values past the ends are held at them (the report loops run one pass past 100%).
+                MyBase.Value = Math.Max(Minimum, Math.Min(Maximum, v))
                 Invalidate()
             End Set
         End Property

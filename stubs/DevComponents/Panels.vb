@@ -262,15 +262,56 @@ End Namespace
 
 Namespace DevComponents.DotNetBar.Controls
 
-    ''' <summary>A titled group: a GroupBox.</summary>
+    ''' <summary>A titled group: a panel with a border, its Text on a title line, the content below.</summary>
     Public Class GroupPanel
-        Inherits GroupBox
+        Inherits Panel
+
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            UpdatePadding()
+        End Sub
+
         Public ReadOnly Property Style As New ElementStyle
         Public ReadOnly Property StyleMouseDown As New ElementStyle
         Public ReadOnly Property StyleMouseOver As New ElementStyle
         Public Property ColorSchemeStyle As eDotNetBarStyle
         Public Property CanvasColor As Color = SystemColors.Control
         Public Property DisabledBackColor As Color = Color.Empty
+
+        <Browsable(True), EditorBrowsable(EditorBrowsableState.Always)>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(v As String)
+                MyBase.Text = v
+                UpdatePadding()
+                Invalidate()
+            End Set
+        End Property
+
+        Private ReadOnly Property TitleHeight As Integer
+            Get
+                Return If(String.IsNullOrEmpty(Text), 2, Font.Height + 6)
+            End Get
+        End Property
+
+        Private Sub UpdatePadding()
+            Padding = New Padding(2, TitleHeight, 2, 2)
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            UpdatePadding()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, 0, 0, ClientSize.Width - 1, ClientSize.Height - 1)
+            If String.IsNullOrEmpty(Text) Then Exit Sub
+            TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(4, 0, ClientSize.Width - 8, TitleHeight), ForeColor,
+                                  TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
 End Namespace

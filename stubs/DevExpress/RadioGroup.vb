@@ -87,11 +87,26 @@ End Namespace
 
 Namespace DevExpress.XtraEditors.Repository
 
+    ''' <summary>The settings of a RadioGroup; between BeginInit and EndInit the buttons are not rebuilt.</summary>
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class RepositoryItemRadioGroup
+        Implements ISupportInitialize
+
+        Friend Event Initialized As EventHandler
+        Friend Property Initializing As Boolean
+
         Public ReadOnly Property Items As New Controls.RadioGroupItemCollection
         Public ReadOnly Property Appearance As New Utils.AppearanceObject
         Public Property Columns As Integer
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Initializing = False
+            RaiseEvent Initialized(Me, EventArgs.Empty)
+        End Sub
     End Class
 
 End Namespace
@@ -114,6 +129,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             AddHandler Properties.Items.Changed, Sub() BuildButtons()
+            AddHandler Properties.Initialized, Sub() BuildButtons()
             AddHandler Properties.Appearance.Changed, Sub() ApplyAppearance()
             BuildButtons()
         End Sub
@@ -162,7 +178,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub BuildButtons()
-            If _initializing Then Exit Sub
+            If _initializing OrElse Properties.Initializing Then Exit Sub
             For Each b In _buttons
                 Controls.Remove(b)
                 b.Dispose()

@@ -397,7 +397,8 @@ Namespace pelnodexModComSpread
                 End If
                 i += 1 + Code.Length
                 Dim Num As String = "", Arg As String = Nothing
-                While i < s.Length AndAlso Char.IsDigit(s(i))
+                ' Only /fz takes a number; the style flags take one digit, so text after them may start with digits.
+                While i < s.Length AndAlso Char.IsDigit(s(i)) AndAlso Code.StartsWith("f") AndAlso (Code = "fz" OrElse Num = "")
                     Num &= s(i) : i += 1
                 End While
                 If Code.StartsWith("f") AndAlso i < s.Length AndAlso s(i) = """"c Then
