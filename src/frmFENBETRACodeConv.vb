@@ -221,11 +221,10 @@ Public Class frmFENBETRACodeConv
             QStr = QStr & " gcj_myung = '" & SqlText(D_gsmR.Myung) & "', "
             QStr = QStr & " gcj_danga = " & D_gsmR.Danga & ", "
             QStr = QStr & " gcj_codegubun = '" & SqlText(D_gsmR.Gubun) & "', "
-            QStr = QStr & " gcj_su = " & D_gsmR.Su & ", "
+            QStr = QStr & " gcj_su = " & If(D_gsmR.Su = 0, "gcj_su", CStr(D_gsmR.Su)) & ", "
             ' The amount is the new unit price times the new count, e.g. 3,000 × 2 = 6,000. A
-            ' blank after-count was filled by ConvList from the first matched record.
-            Dim dKumak As Double = (D_gsmR.Danga * D_gsmR.Su)
-            QStr = QStr & " gcj_kumak = " & dKumak & " "
+            ' blank after-count keeps each record's own count.
+            QStr = QStr & " gcj_kumak = " & D_gsmR.Danga & " * " & If(D_gsmR.Su = 0, "gcj_su", CStr(D_gsmR.Su)) & " "
 
             ' These filters must stay the same as the ones in ConvList, or the list shown would
             ' differ from the records actually changed.
@@ -353,12 +352,8 @@ Public Class frmFENBETRACodeConv
           .Cells(RowIndex + 1, 3).Value = "※변환후※"
           .Cells(RowIndex + 1, 4).Value = D_gsmR.Code
           .Cells(RowIndex + 1, 5).Value = D_gsmR.Myung
-          ' D_gsmR is ByRef. Once filled here, the count is kept for later records and passed back
-          ' to the UPDATE.
-          If D_gsmR.Su = 0 Then
-            D_gsmR.Su = gcjR.Su
-          End If
-          .Cells(RowIndex + 1, 6).Value = D_gsmR.Su
+          ' A blank after-count shows the record's own count.
+          .Cells(RowIndex + 1, 6).Value = If(D_gsmR.Su = 0, gcjR.Su, D_gsmR.Su)
           .Cells(RowIndex + 1, 7).Value = Format(D_gsmR.Danga, "#,##0")
           ' The after amount uses the count shown in column 6 times the new unit price.
           .Cells(RowIndex + 1, 8).Value = Format(Val(.Cells(RowIndex + 1, 6).Value) * D_gsmR.Danga, "#,##0")

@@ -98,7 +98,7 @@ Public Class frmFENBETRACodeEnrollment
                         ' one period.
                         If gindex = 1 Then
                             gsmR.sYmd = ""
-                            sSql = GsmSql(0, gsmR)
+                            sSql = GsmSql(0, New gsmRecord With {.Code = gsmR.Code, .Gubun = gsmR.Gubun})
                             If My_SELECT(myCon, sSql, WSREC.DBDir).Rows.Count > 0 Then
                                 Continue For
                             End If
@@ -279,7 +279,7 @@ Public Class frmFENBETRACodeEnrollment
         gsmR.Code = txtCode.Text
 
         If IsNumeric(gsmR.Code) Then
-            sCode = Format(Val(gsmR.Code), "00000000")
+            gsmR.Code = Format(Val(gsmR.Code), "00000000")
         End If
 
         gsmR.Myung = txtMyung.Text

@@ -251,7 +251,7 @@ Public Class frmFENBETRACodeStats
             Sql_Tail = Sql_Tail & " AND ( "
             ' Each code is matched together with its gubun. The last pair closes without a
             ' trailing OR.
-            For SUrow = 0 To Sucode
+            For SUrow = 1 To Sucode
                 If SUrow < Sucode Then
                     Sql_Tail = Sql_Tail & " (gcj_code = '" & SqlText(SuCODEs(SUrow)) & "' "
                     Sql_Tail = Sql_Tail & " AND gcj_codegubun = '" & SqlText(SuCODEGubun(SUrow)) & "') OR "

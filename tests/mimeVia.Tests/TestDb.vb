@@ -11,7 +11,7 @@ Imports pelnodexModCommon.modCommon
 Public MustInherit Class TestDb
     Implements IDisposable
 
-    Public Shared ReadOnly Connection As String = "server=127.0.0.1;port=3306;user id=gansik;password=gansik;charset=utf8mb4;SslMode=None;database=" &
+    Public Shared ReadOnly Connection As String = "server=127.0.0.1;port=3306;user id=gansik;password=gansik;charset=utf8mb4;SslMode=None;Allow User Variables=True;database=" &
                                                   If(Environment.GetEnvironmentVariable("GANSIK_TEST_DB"), "gansik_test")
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared Answer As DialogResult = DialogResult.OK
