@@ -121,7 +121,10 @@ Module modFENBETRA
                 Application.Run(New frmFENBETRAConv With {.ConvIndex = Index})
             Next
         End If
-        Application.Run(New frmFENBETRAMain)
+        ' The main form disposes itself in Load when the user lacks the right; the start ends then.
+        Dim MainForm As New frmFENBETRAMain
+        AddHandler MainForm.Disposed, Sub() Application.ExitThread()
+        Application.Run(MainForm)
     End Sub
 
     ''' <summary>
