@@ -4,18 +4,27 @@ Imports pelnodexModCommon.modCommon
 Public Class StartTests
     Inherits TestDb
 
-    ''' <summary>Runs Sub Main as the program does, closing the main form once it is up.</summary>
+    ''' <summary>
+    ''' Runs Sub Main as the program does, on a thread of its own as a new process would have,
+    ''' answering its messages and closing the main form once it is up.
+    ''' </summary>
     Private Function Start(User As String) As Boolean
         Dim Shown As Boolean = False
-        Dim Watch As New Timer With {.Interval = 300, .Enabled = True}
-        AddHandler Watch.Tick, Sub()
-                                   For Each f In Application.OpenForms.OfType(Of mimeVia.frmFENBETRAMain).ToList()
-                                       If f.Visible Then Shown = True : f.Close()
-                                   Next
-                               End Sub
         mimeVia.My.Settings.DBConnection = Connection
-        mimeVia.modFENBETRA.Main({User})
-        Watch.Dispose()
+        Dim Run As New Threading.Thread(Sub()
+                                            Dim Watch As New Timer With {.Interval = 300, .Enabled = True}
+                                            AddHandler Watch.Tick, Sub(s, e)
+                                                                       If Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal) Then Closer_Tick(s, e) : Exit Sub
+                                                                       For Each f In Application.OpenForms.OfType(Of mimeVia.frmFENBETRAMain).ToList()
+                                                                           If f.Visible Then Shown = True : f.Close()
+                                                                       Next
+                                                                   End Sub
+                                            mimeVia.modFENBETRA.Main({User})
+                                            Watch.Dispose()
+                                        End Sub)
+        Run.SetApartmentState(Threading.ApartmentState.STA)
+        Run.Start()
+        Run.Join()
         Return Shown
     End Function
 

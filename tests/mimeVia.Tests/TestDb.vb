@@ -64,7 +64,7 @@ Public MustInherit Class TestDb
         Next
     End Sub
 
-    Private Shared Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+    Protected Shared Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.GetType().Name.Contains("MessageBox") Then
                 Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & f.Text)
