@@ -31,6 +31,7 @@ case "$1" in
   test)
     mysql -e "DROP DATABASE IF EXISTS gansik_test"; load gansik_test
     dotnet build tests/mimeVia.Tests/mimeVia.Tests.vbproj -nologo -v q
+    export XDG_DATA_HOME=$(mktemp -d)  # the tests keep their saved settings apart
     timeout 3000 xvfb-run -a -s "-screen 0 1400x1000x24" dotnet test tests/mimeVia.Tests/mimeVia.Tests.vbproj --no-build -nologo --logger "console;verbosity=normal" ;;
   start)
     load gansik

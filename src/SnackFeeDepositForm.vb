@@ -3,6 +3,8 @@ Imports pelnodexVarSetup
 
 Public Class SnackFeeDepositForm
     Friend _depositRecord As modFENBETRA.gcjRecord
+    ' The date and chart that txtDup was looked up or loaded for.
+    Private DupKey As String
     ''' <summary>
     ''' 창닫기
     ''' </summary>
@@ -15,7 +17,7 @@ Public Class SnackFeeDepositForm
     End Sub
     Private Sub frm간식비입금_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Trim(txtChart.Text) = "" Then
-            Call Dispose()
+            Call Close()
             Call Msg("차트를 먼저 선택해주세요.", vbOKOnly, 1, "")
             Exit Sub
         End If
@@ -47,6 +49,7 @@ Public Class SnackFeeDepositForm
         ' is shown with five digits, so 3 becomes "00003".
         If Dup = 0 Then Call DupQuery(Dup, Format(ProcessDateInput.Value, "yyyyMMdd"), txtChart.Text, "1")
         txtDup.Text = Format(Dup, "00000")
+        DupKey = Format(ProcessDateInput.Value, "yyyyMMdd") & txtChart.Text
         ' With the format "#,###" zero becomes an empty string, which Save then rejects as no
         ' amount; 15000 shows as "15,000".
         If IsNumeric(Kumak) Then
@@ -102,9 +105,9 @@ Public Class SnackFeeDepositForm
                             clsG.Kt(WSREC, myCon, "50", "Y", CsRec101)
                             clsG = Nothing
                         End If
-                        ' With no item codes the dialog is disposed after the prompt. The list is
+                        ' With no item codes the dialog is closed after the prompt. The list is
                         ' not reloaded here.
-                        Call Dispose()
+                        Call Close()
                     End If
                 End With
                 Dr = Nothing
@@ -122,7 +125,7 @@ Public Class SnackFeeDepositForm
     ''' The dialog stays open when Save fails validation or the user lacks the right.
     ''' </summary>
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        If Save() Then Call Dispose()
+        If Save() Then Call Close()
     End Sub
     Private Function Save() As Boolean
         Dim gRec As gcjRecord = Nothing
@@ -227,14 +230,16 @@ Public Class SnackFeeDepositForm
     End Sub
 
     ''' <summary>
-    ''' This runs on leaving either the date or the chart and always replaces txtDup with a fresh
-    ''' lookup, including a serial that FirstSetting loaded.
+    ''' This runs on leaving either the date or the chart and replaces txtDup with a fresh lookup
+    ''' when the date or chart changed, so a serial that FirstSetting loaded stays while they do not.
     ''' </summary>
     Private Sub ProcessDateInput_Leave(sender As Object, e As EventArgs) Handles ProcessDateInput.Leave, txtChart.Leave
         If IsNumeric(txtChart.Text) Then txtChart.Text = Format(Val(txtChart.Text), "00000000")
+        If Format(Me.ProcessDateInput.Value, "yyyyMMdd") & txtChart.Text = DupKey Then Exit Sub
         Dim Dup As Integer
         Call DupQuery(Dup, Format(Me.ProcessDateInput.Value, "yyyyMMdd"), txtChart.Text, "1")
         Me.txtDup.Text = Format(Dup, "00000")
+        DupKey = Format(Me.ProcessDateInput.Value, "yyyyMMdd") & txtChart.Text
     End Sub
 
     Private Sub cmdDelete_Click(sender As Object, e As EventArgs) Handles cmdDelete.Click

@@ -108,7 +108,7 @@ Public Class frmDaysPrt
         Dim Row As Integer, gcjRd As MySqlDataReader, SQL As String
         Dim Idx1 As Integer
         Dim B_Total As Double
-        Dim Idxx As Integer, TotalIdx As Integer
+        Dim Idxx As Integer, TotalIdx As Integer, Filled As Boolean
 
         Dim strWard = CStr(pelnodexModCommon.csCombo.SelectedValue(cmbStation, 0))
         Dim gcjList As List(Of gcjRecord), itCount As Integer
@@ -255,7 +255,7 @@ Public Class frmDaysPrt
             Sheets.Columns(3).Visible = True
         End If
 
-        SQL = SQL & " GROUP BY gcj_chart, gcj_ymd, gcj_codegubun "
+        SQL = SQL & " GROUP BY gcj_chart, gcj_ymd, gcj_gubun, gcj_codegubun "
 
         If RdDataType = True Then
             ' The item code filter for withdrawals goes in HAVING, not WHERE, because codegubun is
@@ -497,14 +497,14 @@ Cont1:
             ' 3, the earlier balance, is always kept.
             Do Until K = Sheets.ColumnCount
                 Idxx += 1
-                B_Total = 0
+                B_Total = 0 : Filled = False
                 For Ji = 0 To Row - 1
-                    If IsNumeric(Sheets.Cells(Ji, K).Value) Then B_Total = B_Total + CDbl(Sheets.Cells(Ji, K).Value)
+                    If IsNumeric(Sheets.Cells(Ji, K).Value) Then B_Total = B_Total + CDbl(Sheets.Cells(Ji, K).Value) : Filled = True
                     If Ji = Row - 1 Then
                         Sheets.Cells(Row, K).Value = modFENBETRA.FormatNumber(B_Total)
                         Sheets.Cells(Row, K).HorizontalAlignment = CellHorizontalAlignment.Right
                         If chk0.Checked = True Then
-                            If Trim(Sheets.Cells(Row, K).Value) = "" And K > 3 Then
+                            If Not Filled And K > 3 Then
                                 Sheets.RemoveColumns(K, 1)
                                 K = K - 1
                             End If

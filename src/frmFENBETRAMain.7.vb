@@ -338,10 +338,10 @@ Partial Public Class frmFENBETRAMain
                         With sprGroup.ActiveSheet
                             ' New rows go after the last row with data. An empty group sheet gives
                             ' -1, so the first row written is row 0.
-                            j = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                             ' A chart already in the group list is not added again. Duplicates are
                             ' found by chart number only.
                             If GroupCodeChk(itr.Chart) = False Then
+                                j = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                                 .RowCount = j + 1
                                 .Cells(j, 0).Value = itr.Chart
                                 .Cells(j, 1).Value = itr.SuName

@@ -244,7 +244,7 @@ Partial Public Class frmFENBETRAMain
                 sprData.Focus()
                 ' Sends Enter to the list as if the user pressed it on the new row. DoEvents lets
                 ' that keystroke be handled before focus moves to the entry grid.
-                SendKeys.Send("{enter}")
+                sprData_KeyPress(sprData, New KeyPressEventArgs(Chr(Keys.Return)))
                 Application.DoEvents()
                 EntrySheet.Focus()
             End With
@@ -278,7 +278,7 @@ Partial Public Class frmFENBETRAMain
         Else
             GcjR.Ymd = dtiYmd.Value
         End If
-        If Is완료환자(txtChart.Text?.Trim(), kind:="저장", GcjR.Ymd, showErrMessage:=True) Then
+        If Is완료환자(txtChart.Text?.Trim(), kind:="저장", Format(CDate(GcjR.Ymd), "yyyyMMdd"), showErrMessage:=True) Then
             Exit Sub
         End If
 
@@ -290,6 +290,7 @@ Partial Public Class frmFENBETRAMain
             ' The age is set only when the sex/age text has exactly one "/".
             If UBound(Split(txtSexAge.Text, "/")) = 1 Then ._depositRecord.mNai = Split(txtSexAge.Text, "/")(1)
             ._depositRecord.mBirthday = Replace(txtBirthday.Text, "-", "")
+            ._depositRecord.mBsCode = Replace(txtBs.Text, "/", "")
             Dim bohoTuple = BohojaControl1.GetBohojaTuple()
             ._depositRecord.Boho1 = bohoTuple.Item1.name
             ._depositRecord.BohoTel1 = bohoTuple.Item1.tel
@@ -300,7 +301,7 @@ Partial Public Class frmFENBETRAMain
             ' Opens the dialog up and to the left of the mouse pointer.
             .Location = New Point(MousePosition.X - 300, MousePosition.Y - 420)
             .FirstSetting(txtChart.Text, GcjR.Ymd, txtSuName.Text, GcjR.InGubun, GcjR.Dup, GcjR.Kwange, GcjR.bohoja, GcjR.SunapGubun, GcjR.Kumak, Comment)
-            .ShowDialog()
+            If Not .IsDisposed Then .ShowDialog()
             .Dispose()
 
             ' After the dialog closes, the patient, calendar and list are reloaded so the new

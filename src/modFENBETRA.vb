@@ -112,7 +112,10 @@ Module modFENBETRA
         ' names another user.
         myCon = New MySqlConnection(My.Settings.DBConnection)
         WSREC.DBDir = myCon.Database
-        If UserLogin(If(Args.Length > 0, Args(0), My.Settings.UserID), CurrentUser) = False Then Exit Sub
+        ' Every setting is read here, since 화면저장 writes back only the ones that were read.
+        Dim UserID As String = My.Settings.UserID
+        If Args.Length > 0 Then UserID = Args(0)
+        If UserLogin(UserID, CurrentUser) = False Then Exit Sub
         BaseListR.Load()
         If gcj_indate_Exist() = 1 AndAlso ConvCheck() = False Then
             ' The form is designed disabled, which ShowDialog refuses; it runs alone until it
@@ -885,9 +888,9 @@ Module modFENBETRA
             Dim dv As DataView = ds.Tables(0).DefaultView
             If Trim(Ymd) <> "" Then
 
-                dv.RowFilter = " (( gsm_symd <= '" & Ymd & "' AND gsm_eymd = '' )" &
+                dv.RowFilter = " ((( gsm_symd <= '" & Ymd & "' AND gsm_eymd = '' )" &
                                " OR " &
-                               " ( gsm_symd <= '" & Ymd & "' AND gsm_eymd <> '' AND gsm_eymd >= '" & Ymd & "')" &
+                               " ( gsm_symd <= '" & Ymd & "' AND gsm_eymd <> '' AND gsm_eymd >= '" & Ymd & "'))" &
                                "  AND (gsm_jungji ='' OR gsm_jungji > '" & Ymd & "')) "
             End If
 
@@ -983,9 +986,9 @@ Module modFENBETRA
         BQ = BQ & " WHERE  1=1 "
         Select Case gIndex
             Case 0
-                BQ = BQ & " AND (( gsm_symd <= '" & gsmR.Ymd & "' AND gsm_eymd = '' )" &
+                BQ = BQ & " AND ((( gsm_symd <= '" & gsmR.Ymd & "' AND gsm_eymd = '' )" &
                           " OR " &
-                          " ( gsm_symd <= '" & gsmR.Ymd & "' AND gsm_eymd <> '' AND gsm_eymd >= '" & gsmR.Ymd & "') "
+                          " ( gsm_symd <= '" & gsmR.Ymd & "' AND gsm_eymd <> '' AND gsm_eymd >= '" & gsmR.Ymd & "')) "
                 BQ = BQ & " AND (gsm_jungji ='' OR gsm_jungji > '" & gsmR.Ymd & "')) "
             Case 1
                 BQ = BQ & " AND ( gsm_symd > '" & gsmR.Ymd & "'" &

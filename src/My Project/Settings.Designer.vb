@@ -17,7 +17,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;port=3306;user id=gansik;password=gansik;database=gansik;charset=utf8mb4;SslMode=None")>
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;port=3306;user id=gansik;password=gansik;database=gansik;charset=utf8mb4;SslMode=None;Allow User Variables=True")>
         Public Property DBConnection() As String
             Get
                 Return CType(Me("DBConnection"), String)

@@ -335,13 +335,15 @@ Namespace pelnodexModCommon
             Next
         End Sub
 
-        ''' <summary>Processes window messages for the given milliseconds.</summary>
-        Public Sub DoEvents(Milliseconds As Integer)
-            Dim Until As Date = Now.AddMilliseconds(Milliseconds)
-            Do
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Loop While Now < Until
+        Private DoEventsCalls As Integer
+
+        ''' <summary>
+        ''' Processes window messages on every Count-th call: the reports call it once per line, so it keeps
+        ''' them responsive without slowing them down.
+        ''' </summary>
+        Public Sub DoEvents(Count As Integer)
+            DoEventsCalls += 1
+            If Count <= 1 OrElse DoEventsCalls Mod Count = 0 Then Application.DoEvents()
         End Sub
 
         ''' <summary>True when a form of that Name is open; with Activate it is restored and brought to the front.</summary>
