@@ -172,6 +172,7 @@ Public Class DepositTests
                     p.WaitForExit()
                     If t.Contains("00000001") AndAlso t.Contains("15,000") Then Text = t
                 End Using
+                If Text <> "" Then IO.File.Delete(Pdf) : Exit For
             Next
             If Text <> "" Then Exit For
             Threading.Thread.Sleep(250)
