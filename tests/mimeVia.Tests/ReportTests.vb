@@ -15,8 +15,6 @@ Public Class ReportTests
     Private ReadOnly Main As frmFENBETRAMain
 
     Public Sub New()
-        ' The program's DBConnection setting allows user variables, which J27's query sets.
-        myCon = New MySqlConnection(Connection & ";Allow User Variables=True")
         Exec(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "reports.sql")))
         Main = New frmFENBETRAMain
         Main.Show()
