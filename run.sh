@@ -4,7 +4,7 @@
 set -e
 cd "$(dirname "$0")"
 need=""
-for p in mono-complete mariadb-server xvfb xauth cups printer-driver-cups-pdf fonts-nanum; do
+for p in mono-complete mariadb-server xvfb xauth cups printer-driver-cups-pdf fonts-nanum poppler-utils; do
   dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then
