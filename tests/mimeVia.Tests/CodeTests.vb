@@ -28,12 +28,6 @@ Public Class CodeTests
         Pump()
     End Sub
 
-    Private Function Open(Of T As Form)(Item As DevComponents.DotNetBar.ButtonItem) As T
-        Item.RaiseClick()
-        Pump()
-        Return Application.OpenForms.OfType(Of T).Single()
-    End Function
-
     ''' <summary>Sends the grid what a mouse click (and double-click) or an Enter key on a cell sends.</summary>
     Private Shared Sub Raise(Spr As FpSpread, Name As String, e As EventArgs)
         GetType(FpSpread).GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Spr, {e})

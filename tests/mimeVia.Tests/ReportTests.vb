@@ -21,13 +21,6 @@ Public Class ReportTests
         Pump()
     End Sub
 
-    ''' <summary>Clicks a left-bar item and returns the report form it opened.</summary>
-    Private Function Open(Of T As Form)(Item As DevComponents.DotNetBar.ButtonItem) As T
-        Item.RaiseClick()
-        Pump()
-        Return Application.OpenForms.OfType(Of T).Single()
-    End Function
-
     ''' <summary>The texts of one row; a negative Row counts from the end (-1 the last).</summary>
     Private Shared Function Cells(Sheet As SheetView, Row As Integer) As String()
         If Row < 0 Then Row = Sheet.RowCount + Row

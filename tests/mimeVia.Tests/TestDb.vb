@@ -56,6 +56,13 @@ Public MustInherit Class TestDb
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0) & "")
     End Function
 
+    ''' <summary>Clicks a left-bar item of the main form and returns the form it opened.</summary>
+    Public Shared Function Open(Of T As Form)(Item As DevComponents.DotNetBar.ButtonItem) As T
+        Item.RaiseClick()
+        Pump()
+        Return Application.OpenForms.OfType(Of T).Single()
+    End Function
+
     ''' <summary>Lets the forms handle what is waiting, as a user's pause would.</summary>
     Public Shared Sub Pump(Optional Times As Integer = 5)
         For i As Integer = 1 To Times
