@@ -1,6 +1,3 @@
-Imports MySql.Data.MySqlClient
-Imports pelnodexModCommon.modCommon
-
 ''' <summary>
 ''' The patient's two guardians, name and phone each, from the latest admission (it) of the chart.
 ''' </summary>
@@ -27,19 +24,13 @@ Public Class BohojaControl
 
     Public Sub LoadList(ByVal Chart As String)
         Clear()
-        Using Command As New MySqlCommand(" SELECT it_guardianname, it_guardiantel, it_guardianname2, it_guardiantel2 FROM it " &
-                                          " WHERE it_chart = @chart ORDER BY it_ibymd DESC LIMIT 1 ", myCon)
-            Command.Parameters.AddWithValue("@chart", Chart)
-            Dim dt As New DataTable
-            Using da As New MySqlDataAdapter(Command)
-                da.Fill(dt)
-            End Using
-            If dt.Rows.Count = 0 Then Exit Sub
-            For i As Integer = 0 To 1
-                txtName(i).Text = dt.Rows(0)(i * 2) & ""
-                txtTel(i).Text = dt.Rows(0)(i * 2 + 1) & ""
-            Next
-        End Using
+        Dim dt As DataTable = ParamSelect(" SELECT it_guardianname, it_guardiantel, it_guardianname2, it_guardiantel2 FROM it " &
+                                          " WHERE it_chart = @chart ORDER BY it_ibymd DESC LIMIT 1 ", "@chart", Chart)
+        If dt.Rows.Count = 0 Then Exit Sub
+        For i As Integer = 0 To 1
+            txtName(i).Text = dt.Rows(0)(i * 2) & ""
+            txtTel(i).Text = dt.Rows(0)(i * 2 + 1) & ""
+        Next
     End Sub
 
     Public Sub Clear()

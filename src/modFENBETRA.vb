@@ -146,7 +146,7 @@ Module modFENBETRA
     ''' The connection is not opened here. Fill opens a closed connection and closes it again by
     ''' itself.
     ''' </summary>
-    Private Function ParamSelect(ByVal Query As String, ByVal ParamArray NameValues() As Object) As DataTable
+    Friend Function ParamSelect(ByVal Query As String, ByVal ParamArray NameValues() As Object) As DataTable
         Dim dt As New DataTable
         Using Command As New MySqlCommand(Query, myCon)
             AddParams(Command, NameValues)

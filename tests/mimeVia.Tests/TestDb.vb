@@ -44,11 +44,7 @@ Public MustInherit Class TestDb
     End Sub
 
     Public Shared Function Rows(Sql As String) As DataTable
-        Dim dt As New DataTable
-        Using da As New MySqlDataAdapter(Sql, myCon)
-            da.Fill(dt)
-        End Using
-        Return dt
+        Return mimeVia.modFENBETRA.ParamSelect(Sql)
     End Function
 
     Public Shared Function Scalar(Sql As String) As String
