@@ -497,28 +497,27 @@ Namespace pelnodexModComSpread
             Dim TotalW As Single = RowHeaderWidth + Cols.Sum(Function(c) Sheet.Columns(c).Width)
             If FitWidth AndAlso TotalW * Scale > Bounds.Width Then Scale = Bounds.Width / TotalW
             Dim AvailW As Single = Bounds.Width / Scale - RowHeaderWidth
-            Groups = New List(Of List(Of Integer)) From {New List(Of Integer)}
-            Dim W As Single = 0
-            For Each c In Cols
-                If W + Sheet.Columns(c).Width > AvailW AndAlso Groups.Last().Count > 0 Then
-                    Groups.Add(New List(Of Integer)) : W = 0
-                End If
-                Groups.Last().Add(c) : W += Sheet.Columns(c).Width
-            Next
+            Groups = SplitPages(Cols, Function(c) Sheet.Columns(c).Width, AvailW)
 
             Dim TopH As Single = DrawLines(G, ParseCodes(Header, 1, 1), 0, 0, 0, False)
             Dim BottomH As Single = DrawLines(G, ParseCodes(Footer, 1, 1), 0, 0, 0, False)
             Dim AvailH As Single = (Bounds.Height - TopH - BottomH - 10) / Scale - HeaderRows.Sum(Function(r) Sheet.ColumnHeader.Rows(r).Height)
-            RowPages = New List(Of List(Of Integer)) From {New List(Of Integer)}
-            Dim H As Single = 0
-            For Each r In Rows
-                If H + Sheet.Rows(r).Height > AvailH AndAlso RowPages.Last().Count > 0 Then
-                    RowPages.Add(New List(Of Integer)) : H = 0
-                End If
-                RowPages.Last().Add(r) : H += Sheet.Rows(r).Height
-            Next
+            RowPages = SplitPages(Rows, Function(r) Sheet.Rows(r).Height, AvailH)
             Page = 0
         End Sub
+
+        ''' <summary>Cuts Items into runs whose sizes add up to at most Avail (each run holds one at least).</summary>
+        Private Shared Function SplitPages(Items As List(Of Integer), Size As Func(Of Integer, Single), Avail As Single) As List(Of List(Of Integer))
+            Dim Pages As New List(Of List(Of Integer)) From {New List(Of Integer)}
+            Dim Used As Single = 0
+            For Each i In Items
+                If Used + Size(i) > Avail AndAlso Pages.Last().Count > 0 Then
+                    Pages.Add(New List(Of Integer)) : Used = 0
+                End If
+                Pages.Last().Add(i) : Used += Size(i)
+            Next
+            Return Pages
+        End Function
 
         Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
             Dim G As Graphics = e.Graphics
