@@ -112,7 +112,10 @@ Module modFENBETRA
         ' names another user.
         myCon = New MySqlConnection(My.Settings.DBConnection)
         WSREC.DBDir = myCon.Database
-        ' Every setting is read here, since 화면저장 writes back only the ones that were read.
+        ' Every setting is read here, since 화면저장 writes back only the ones that were read; Mono
+        ' writes a setting that still stands at its default back empty, so these two are set to themselves.
+        My.Settings.DBConnection = My.Settings.DBConnection
+        My.Settings.UserID = My.Settings.UserID
         Dim UserID As String = My.Settings.UserID
         If Args.Length > 0 Then UserID = Args(0)
         If UserLogin(UserID, CurrentUser) = False Then Exit Sub

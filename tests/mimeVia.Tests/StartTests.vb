@@ -8,7 +8,7 @@ Public Class StartTests
     ''' Runs Sub Main as the program does, on a thread of its own as a new process would have,
     ''' answering its messages and closing the main form once it is up.
     ''' </summary>
-    Private Function Start(User As String) As Boolean
+    Private Function Start(User As String, Optional OnShown As Action(Of mimeVia.frmFENBETRAMain) = Nothing) As Boolean
         Dim Shown As Boolean = False
         mimeVia.My.Settings.DBConnection = Connection
         Dim Run As New Threading.Thread(Sub()
@@ -16,7 +16,9 @@ Public Class StartTests
                                             AddHandler Watch.Tick, Sub(s, e)
                                                                        If Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal) Then Closer_Tick(s, e) : Exit Sub
                                                                        For Each f In Application.OpenForms.OfType(Of mimeVia.frmFENBETRAMain).ToList()
-                                                                           If f.Visible Then Shown = True : f.Close()
+                                                                           If Not f.Visible Then Continue For
+                                                                           If OnShown IsNot Nothing Then OnShown(f)
+                                                                           Shown = True : f.Close()
                                                                        Next
                                                                    End Sub
                                             mimeVia.modFENBETRA.Main({User})
@@ -44,6 +46,16 @@ Public Class StartTests
         Assert.False(Start("guest"))
         Assert.False(Start("nobody"))
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM pel_loginlog WHERE log_user = 'nobody'"))
+    End Sub
+
+    <Fact>
+    Public Sub J12_ScreenSaveOfNewUserKeepsDefaultSettings()
+        ' A new user has no settings file yet.
+        IO.File.Delete(Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath)
+        mimeVia.My.Settings.Reload()
+        Assert.True(Start("admin", Sub(f) f.btn화면저장.RaiseClick()))
+        mimeVia.My.Settings.Reload()
+        Assert.Equal("admin", mimeVia.My.Settings.UserID)
     End Sub
 
     <Fact>
