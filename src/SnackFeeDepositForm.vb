@@ -136,7 +136,7 @@ Public Class SnackFeeDepositForm
         gRec.InGubun = Strings.Left(cmbGubun.Text, 2)
         gRec.Dup = txtDup.Text
 
-        If Trim(gRec.Gubun) = "" Then
+        If Trim(gRec.InGubun) = "" Then
             Call Msg("항목을 선택하세요.!!!", vbOKOnly, 1, "")
             Call cmbGubun.Focus()
             rtn = False

@@ -190,7 +190,7 @@ Public Class frmFENBETRAConv
                     gcjmR.Gubun = Trim(dr(3) & "")
                     gcjmR.Num = Trim(dr(4) & "")
                     gcjmR.Dc = 0
-                    gcjmR.InDate = Format(Date.Now, "yyyyMMddHHmmss")
+                    gcjmR.DateNow = Format(Date.Now, "yyyyMMddHHmmss")
 
                     ' A roster entry is inserted only if none exists for the same gubun, date and
                     ' number, so reruns do not add duplicates.

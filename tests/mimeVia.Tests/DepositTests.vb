@@ -137,7 +137,7 @@ Public Class DepositTests
     End Sub
 
     <Fact>
-    Public Sub J14_AmountZeroIsRefusedAndTheDialogStays()
+    Public Sub J14_AmountZeroOrNoCategoryIsRefusedAndTheDialogStays()
         Dim StillOpen As Boolean
         NewDeposit(Sub(d)
                        d.txtKumak.Text = "0"
@@ -149,6 +149,24 @@ Public Class DepositTests
                    End Sub)
         Assert.True(StillOpen)
         Assert.Equal(2, Messages.Count) ' the refusal, once for 저장 and once for 출력
+        ' No category, and the prompt's Yes meets a user without the right to edit them: the dialog
+        ' opens with an empty category.
+        Exec("DELETE FROM kt WHERE kt_code LIKE '50%' AND kt_code <> '5000'")
+        Exec("DELETE FROM pel_auth WHERE auth_program = '기타코드등록'")
+        Answer = DialogResult.Yes
+        StillOpen = False
+        Try
+            NewDeposit(Sub(d)
+                           d.txtKumak.Text = "3000"
+                           d.cmdSave.PerformClick()
+                           Pump()
+                           StillOpen = d.Visible
+                       End Sub)
+        Finally
+            Exec("INSERT INTO pel_auth (auth_user, auth_program, auth_rights) VALUES ('admin', '기타코드등록', 'siud')")
+        End Try
+        Assert.True(StillOpen)
+        Assert.Equal(5, Messages.Count) ' the prompt, the missing right and the refusal
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj"))
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcjm"))
     End Sub

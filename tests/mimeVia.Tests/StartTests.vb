@@ -69,6 +69,7 @@ Public Class StartTests
         Assert.Equal("3", Scalar("SELECT COUNT(*) FROM test.gcj_backup" & Format(Date.Now, "yyyyMMdd")))
         Dim Heads = Rows("SELECT gcjm_chart, gcjm_gubun FROM gcjm ORDER BY gcjm_chart, gcjm_gubun")
         Assert.Equal(2, Heads.Rows.Count)
+        Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcjm WHERE gcjm_indate = ''"))
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj g LEFT JOIN gcjm m ON m.gcjm_ymd = g.gcj_ymd AND m.gcjm_gubun = g.gcj_gubun AND m.gcjm_num = g.gcj_num WHERE m.gcjm_chart IS NULL"))
     End Sub
 End Class
