@@ -257,7 +257,7 @@ Partial Public Class frmFENBETRAMain
             Dim j As single
             For i as integer = 0 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data) Step 1
                 
-                If trim(.Cells(i, 4).Value) <> "" Then
+                If .Rows(i).Visible AndAlso trim(.Cells(i, 4).Value) <> "" Then
                     j += CSng(.Cells(i, 4).Value)
                 End If
 

@@ -140,6 +140,7 @@ Partial Public Class frmFENBETRAMain
                     .SetActiveCell(.ActiveRowIndex + 1, 0)
                 End If
             End With
+            CurJunGaesan()
         End If
 
         SS1 = Nothing

@@ -48,7 +48,10 @@ Namespace pelnodexModComSpread
                     Y += rh
                 End If
             Next
-            Dim P As Point = Ctrl.Parent.PointToClient(Spread.PointToScreen(New Point(CInt(X), CInt(Y))))
+            ' In the grid's own parent its location places the point with no window handle made: under
+            ' Mono a grid whose handle is made while its tab page is hidden stays out of the page.
+            Dim P As Point = If(Ctrl.Parent Is Spread.Parent, Spread.Location + New Size(CInt(X), CInt(Y)),
+                                Ctrl.Parent.PointToClient(Spread.PointToScreen(New Point(CInt(X), CInt(Y)))))
             Ctrl.SetBounds(P.X + 1, P.Y + Math.Max(0, CInt(H) - Ctrl.Height), CInt(Sheet.Columns(Column).Width) - 1, Ctrl.Height)
             Ctrl.BringToFront()
         End Sub

@@ -301,11 +301,18 @@ Public Class MainFormTests
         F.EntrySheet.ActiveSheet.SetActiveCell(1, 0)
         Key(F.EntrySheet, Keys.Delete)
         Assert.Equal("", Cell(F.EntrySheet, 1, 0))
-        ' Tab 코드별: a double click on a code adds it.
+        Assert.Equal("3,600", F.txtDsum.Text)
+        ' Tab 코드별 shows its codes on screen; a double click on a code adds it.
         F.stabSearch.SelectedTabIndex = 1
         Pump()
         Dim Codes = Enumerable.Range(0, F.sprGsm.Sheets(0).RowCount).Select(Function(r) F.sprGsm.Sheets(0).Cells(r, 0).Text).ToList()
         Assert.Equal({"00000001", "00000008", "00000002", "00000004", "00000003"}, Codes)
+        Dim Area = F.sprGsm.GetCellRectangle(0, 0, 0, 1)
+        Area.Offset(F.SuperTabControlPanel9.PointToScreen(F.sprGsm.Location))
+        Using Shot As New Bitmap(Area.Width, Area.Height), G = Graphics.FromImage(Shot)
+            G.CopyFromScreen(Area.Location, Point.Empty, Area.Size)
+            Assert.Contains(Enumerable.Range(0, Area.Width), Function(x) Shot.GetPixel(x, Area.Height \ 2) <> Shot.GetPixel(0, 0))
+        End Using
         Click(F.sprGsm, Codes.IndexOf("00000003"), 1, Twice:=True)
         Assert.Equal("00000003|물티슈|1|3,000|3,000", EntryRow(1))
         ' Tab 분류별: pick a category, double click a code.
@@ -355,6 +362,7 @@ Public Class MainFormTests
         Type(F.EntrySheet, 0, 2, "4")
         F.EntrySheet.ActiveSheet.SetActiveCell(1, 0)
         Key(F.EntrySheet, Keys.Delete)
+        Assert.Equal("2,000", F.txtDsum.Text)
         F.cmdSave.PerformClick()
         Pump()
         Saved = Rows(Q)
