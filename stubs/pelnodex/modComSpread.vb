@@ -348,6 +348,11 @@ Namespace pelnodexModComSpread
                 AddHandler Doc.BeginPrint, Sub() Groups = Nothing
                 AddHandler Doc.PrintPage, AddressOf PrintPage
                 If Preview Then
+                    ' Mono previews each page on a bitmap of the paper standing upright, so a landscape
+                    ' page is previewed upright on the paper turned sideways.
+                    With Doc.DefaultPageSettings
+                        If Landscape Then .PaperSize = New PaperSize(.PaperSize.PaperName, .PaperSize.Height, .PaperSize.Width) : .Landscape = False
+                    End With
                     Using d As New PrintPreviewDialog With {.Document = Doc, .Width = 900, .Height = 700}
                         d.ShowDialog()
                     End Using

@@ -64,6 +64,22 @@ Public Class ReportTests
                      {"20261210", "20261211", "20261212", "20261213", "간식비", "병원비", "기타", "지출계", "수입계"}.Select(Function(h) Cells(s, -1)(HeaderCol(s, h))).ToArray())
         Assert.Equal("2,000", Pick(s, 1, "00000001", "20261213")(0))
         Assert.DoesNotContain("20261214", Enumerable.Range(0, s.ColumnCount).Select(Function(c) s.ColumnHeader.Cells(0, c).Text))
+        ' The preview draws its landscape pages as the print does, on the preview's own controller.
+        Dim Pages As Printing.PreviewPageInfo() = Nothing
+        Dim Watch As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler Watch.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of PrintPreviewDialog).FirstOrDefault(Function(x) x.Visible)
+                                   If d Is Nothing Then Return
+                                   Watch.Dispose()
+                                   Dim Controller As New Printing.PreviewPrintController
+                                   d.Document.PrintController = Controller
+                                   d.Document.Print()
+                                   Pages = Controller.GetPreviewPageInfo()
+                                   d.Close()
+                               End Sub
+        f.cmdPreview.PerformClick()
+        Assert.NotEmpty(Pages)
+        Assert.All(Pages, Sub(p) Assert.True(p.Image.Width > p.Image.Height))
     End Sub
 
     <Fact>
