@@ -50,8 +50,10 @@ Public Class StartTests
 
     <Fact>
     Public Sub J12_ScreenSaveOfNewUserKeepsDefaultSettings()
-        ' A new user has no settings file yet.
-        IO.File.Delete(Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath)
+        ' A new user has no settings file yet (the test host's, in a folder named after this assembly).
+        For Each Config In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            If Config.Contains(GetType(StartTests).Assembly.GetName().Name & "_") Then IO.File.Delete(Config)
+        Next
         mimeVia.My.Settings.Reload()
         Assert.True(Start("admin", Sub(f) f.btn화면저장.RaiseClick()))
         mimeVia.My.Settings.Reload()
