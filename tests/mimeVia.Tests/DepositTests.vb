@@ -22,17 +22,6 @@ Public Class DepositTests
         Assert.Equal("00000001", Main.txtChart.Text)
     End Sub
 
-    ''' <summary>Does what the user does in the next dialog that opens (the one Ready picks), as soon as it shows.</summary>
-    Private Shared Sub InDialog(Ready As Func(Of Form, Boolean), Act As Action(Of Form))
-        Dim Watch As New Timer With {.Interval = 100, .Enabled = True}
-        AddHandler Watch.Tick, Sub()
-                                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso Ready(x))
-                                   If f Is Nothing Then Return
-                                   Watch.Dispose()
-                                   Act(f)
-                               End Sub
-    End Sub
-
     ''' <summary>The actions run inside the dialog's message loop; what they read is checked after it closes.</summary>
     Private Shared Sub InDeposit(Act As Action(Of SnackFeeDepositForm))
         InDialog(Function(f) TypeOf f Is SnackFeeDepositForm,

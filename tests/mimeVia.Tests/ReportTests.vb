@@ -66,17 +66,15 @@ Public Class ReportTests
         Assert.DoesNotContain("20261214", Enumerable.Range(0, s.ColumnCount).Select(Function(c) s.ColumnHeader.Cells(0, c).Text))
         ' The preview draws its landscape pages as the print does, on the preview's own controller.
         Dim Pages As Printing.PreviewPageInfo() = Nothing
-        Dim Watch As New Timer With {.Interval = 100, .Enabled = True}
-        AddHandler Watch.Tick, Sub()
-                                   Dim d = Application.OpenForms.OfType(Of PrintPreviewDialog).FirstOrDefault(Function(x) x.Visible)
-                                   If d Is Nothing Then Return
-                                   Watch.Dispose()
-                                   Dim Controller As New Printing.PreviewPrintController
-                                   d.Document.PrintController = Controller
-                                   d.Document.Print()
-                                   Pages = Controller.GetPreviewPageInfo()
-                                   d.Close()
-                               End Sub
+        InDialog(Function(x) TypeOf x Is PrintPreviewDialog,
+                 Sub(x)
+                     Dim d = DirectCast(x, PrintPreviewDialog)
+                     Dim Controller As New Printing.PreviewPrintController
+                     d.Document.PrintController = Controller
+                     d.Document.Print()
+                     Pages = Controller.GetPreviewPageInfo()
+                     d.Close()
+                 End Sub)
         f.cmdPreview.PerformClick()
         Assert.NotEmpty(Pages)
         Assert.All(Pages, Sub(p) Assert.True(p.Image.Width > p.Image.Height))

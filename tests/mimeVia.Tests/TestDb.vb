@@ -59,6 +59,17 @@ Public MustInherit Class TestDb
         Return Application.OpenForms.OfType(Of T).Single()
     End Function
 
+    ''' <summary>Does what the user does in the next dialog that opens (the one Ready picks), as soon as it shows.</summary>
+    Public Shared Sub InDialog(Ready As Func(Of Form, Boolean), Act As Action(Of Form))
+        Dim Watch As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler Watch.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso Ready(x))
+                                   If f Is Nothing Then Return
+                                   Watch.Dispose()
+                                   Act(f)
+                               End Sub
+    End Sub
+
     ''' <summary>Lets the forms handle what is waiting, as a user's pause would.</summary>
     Public Shared Sub Pump(Optional Times As Integer = 5)
         For i As Integer = 1 To Times
