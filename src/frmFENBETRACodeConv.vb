@@ -46,6 +46,8 @@ Public Class frmFENBETRACodeConv
     ' read.
     gsmR.Code = Split(dlg.RECODE, ",")(0)
     If Trim(gsmR.Code) = "" Then
+      dlg.Dispose()
+      dlg = Nothing
       Exit Sub
     End If
     gsmR.Myung = Split(dlg.RECODE, ",")(1)
