@@ -119,7 +119,7 @@ Public Class frmFENBETRACodeSearch
                             .Gubun = dRm("gsm_gubun") & "",
                             .Chamgo = dRm("gsm_chamgo") & ""
                         }
-                        If Trim(preGubun) <> gsmR.Gubun Then
+                        If Trim(preGubun) <> Trim(gsmR.Gubun) Then
                             preGubun = gsmR.Gubun
                             .RowCount = RowIndex + 1
                             KtQuery(gsmR.Gubun, preGubunSang, Nothing)
