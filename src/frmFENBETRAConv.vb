@@ -23,11 +23,13 @@ Public Class frmFENBETRAConv
                     modCommon.LogoutTimerMessageList.Add(ConvMsg)
                 End If
 
-                Conv()
-
-                If LogoutTimerMessageList.Contains(ConvMsg) = True Then
-                    LogoutTimerMessageList.Remove(ConvMsg)
-                End If
+                Try
+                    Conv()
+                Finally
+                    If LogoutTimerMessageList.Contains(ConvMsg) = True Then
+                        LogoutTimerMessageList.Remove(ConvMsg)
+                    End If
+                End Try
         End Select
 
         ' The work runs on the UI thread inside Shown, so the form closes itself when it finishes.
@@ -225,7 +227,7 @@ Public Class frmFENBETRAConv
         Dim ChkRows() As DataRow
 
         Dim ReNum = Sub(Ymd As String, Gubun As String, Chart As String, ByRef Number As String)
-                        QueryText = " SELECT ifnull(MAX(gcj_num), 0) FROM gcj "
+                        QueryText = " SELECT ifnull(MAX(gcj_num * 1), 0) FROM gcj "
                         QueryText &= " WHERE (gcj_num * 1) > 0 "
                         QueryText &= " AND gcj_ymd = '" & EscapeSql(Ymd) & "' "
                         QueryText &= " AND gcj_gubun = '" & EscapeSql(Gubun) & "' "
@@ -372,6 +374,8 @@ Public Class frmFENBETRAConv
                         modFENBETRA.DupQuery(Dup, gcjR.Ymd, gcjR.Chart, Gubun)
                         SQL = Replace(SQL, Strings.Left(SQL, InStr(SQL, " gcj_num", CompareMethod.Text)), "UPDATE gcj SET gcj_dup = '" & Dup & "', ", 1)
                         modCommon.My_EXECUTE(modCommon.myCon, SQL, modCommon.WSREC.DBDir)
+                    Else
+                        ErrLog2("지급데이터 변환 - " & ex.Message, True)
                     End If
                     Exit Try
                 End Try
