@@ -225,6 +225,7 @@ Partial Public Class frmFENBETRAMain
                                 If curWard <> aWard Then
                                     .RowCount = R + 1
                                     curWard = aWard
+                                    bStation = ""
                                     ChkSetting(sprData.Sheets(1), aWard, R, 0, True)
                                     .Cells(R, 0).Tag = aWard
                                     R = R + 1
@@ -351,7 +352,7 @@ Partial Public Class frmFENBETRAMain
                                         .Cells(R, 7).ForeColor = Color.Blue
                                         .Rows(R).BackColor = ColorTranslator.FromOle(RGB(226, 253, 254))
                                     Case "2" '지급
-                                        If Trim(gcjmR.Chamgo = "") = True Then
+                                        If Trim(gcjmR.Chamgo) = "" Then
                                             gcjmR.Gubun = "지급"
                                         Else
                                             gcjmR.Gubun = "지급[참고]"
@@ -378,14 +379,14 @@ Partial Public Class frmFENBETRAMain
                                 R = R + 1
 
                                 ' Columns 0 to 6 are merged down from the chart's first row: over
-                                ' all its rows when the chart ends the table, otherwise over two
-                                ' rows when the next row has the same chart.
+                                ' all its rows when the chart ends the table, otherwise down to
+                                ' the next row when that row has the same chart.
                                 If i = tmpTable.Rows.Count - 1 Then
                                     addCellSpan(StartRow, R - StartRow)
                                 Else
                                     HRow = tmpTable.Rows(i + 1)
                                     If Trim(gcjmR.Chart) = Trim(HRow("gcjm_chart") & "") Then
-                                        addCellSpan(StartRow, 2)
+                                        addCellSpan(StartRow, R - StartRow + 1)
                                     End If
                                 End If
 
