@@ -66,9 +66,10 @@ Partial Public Class frmFENBETRAMain
         Dim LinePrint = Sub()
                             Dim Row As Integer
                             With DropDownSpread.ActiveSheet
-                                Row = .RowCount
-                                .RowCount += 1
-                                .Cells(Row, 5).Formula = "SUM(F" & ColSp & "," & Row & ")"
+                                If i >= .RowCount Then .RowCount += 100
+                                Row = i
+                                i += 1
+                                .Cells(Row, 5).Value = Format(SumAmt, "#,##0")
                                 .Cells(Row, 5).HorizontalAlignment = CellHorizontalAlignment.Right
                                 .SetRowHeight(Row, 1.5)
                                 .Cells(Row, 0, Row, 5).BackColor = Color.Black
