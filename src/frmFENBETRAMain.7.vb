@@ -401,6 +401,7 @@ Partial Public Class frmFENBETRAMain
         AAA.InjukSearch(WSREC, myCon, "차트", Recode)
         ' Only the first 8 characters of the search result are used as the chart number.
         Recode = Strings.Left(Recode, 8)
+        If Trim(Recode) = "" Then Exit Sub
 
         ' The form is cleared first so the patient fields and rows filled next are not
         ' overwritten.
