@@ -193,7 +193,7 @@ Partial Public Class frmFENBETRAMain
         Clear()
 
         ' The list is refreshed around the first saved patient.
-        SprDataQuery("", "", sprData.ActiveSheetIndex, searchList(0).Chart)
+        SprDataQuery("", "", sprData.ActiveSheetIndex, If(searchList.Count > 0, searchList(0).Chart, ""))
 
         Select Case True
             Case txtSsuname.Visible
@@ -218,6 +218,7 @@ Partial Public Class frmFENBETRAMain
         Dim Chart As String = ""
         If AuthChk(CurrentUser, "간식비관리", "iu", True) = False Then Exit Sub
         Chart = Trim(txtChart.Text)
+        If Is완료환자(Chart, kind:="저장", showErrMessage:=True) Then Exit Sub
         If Save(Chart) = False Then
             Exit Sub
         End If
