@@ -43,6 +43,7 @@ Public Class frmPatientPrt
         ' click starting a second run mid-fill.
         Call ButtonEnabled(False)
 
+        If IsNumeric(txtChart.Text) Then txtChart.Text = Format(Val(txtChart.Text), "00000000")
         strChart = txtChart.Text
 
         If optList.Checked Then
