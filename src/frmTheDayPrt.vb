@@ -120,6 +120,7 @@ Public Class frmTheDayPrt
                                 .Cells(chLine, 0).BackColor = ColorTranslator.FromOle(RGB(248, 240, 218))
                                 .Cells(chLine, 0).Font = New Font("돋움", 10, FontStyle.Bold)
                                 chLine += 1
+                                If .RowCount <= chLine Then .RowCount += 1000
                             End If
                             ' Example: "20161101" becomes "2016-11-01".
                             .Cells(chLine, 1).Value = Format(Val(DB_CurrRecord.Ymd), "####-##-##")
