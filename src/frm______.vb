@@ -82,6 +82,10 @@ Public Class frm현재잔고조회
                 .RowCount = myTable.Rows.Count
                 For Each dr As DataRow In myTable.Rows
                     Application.DoEvents()
+                    If Me.IsDisposed Then
+                        myTable.Dispose()
+                        Exit Sub
+                    End If
 
                     Dim sChart As String = Trim(dr("it_chart") & "")
                     Dim sSuname As String = Trim(dr("it_suname") & "")
