@@ -527,7 +527,11 @@ Public Class frmFENBETRACodeStats
         frmx.ShowDialog()
         gsmR.Code = Split(frmx.RECODE, ",")(0)
         ' An empty first field exits without adding a row.
-        If Trim(gsmR.Code) = "" Then Exit Sub
+        If Trim(gsmR.Code) = "" Then
+            frmx.Dispose()
+            frmx = Nothing
+            Exit Sub
+        End If
         gsmR.Myung = Split(frmx.RECODE, ",")(1)
         gsmR.Gubun = Split(frmx.RECODE, ",")(2)
 
