@@ -302,7 +302,7 @@ Partial Public Class frmFENBETRAMain
                 for Each dr as DataRow in dt1.Rows
                     gsmR = GsmStructure(dr)
 
-                    If trim(gubun) <> gsmR.Gubun Then
+                    If trim(gubun) <> trim(gsmR.Gubun) Then
                         Gubun = gsmR.Gubun
                         sprGsm.Sheets(1).RowCount = i + 1
                         KtQuery(gsmR.Gubun, kTData, Nothing)
