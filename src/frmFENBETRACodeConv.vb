@@ -392,6 +392,7 @@ Public Class frmFENBETRACodeConv
     Dim dRec As String = ""
     myLib = pelnodexModCommon.modCommon.DllReflection("pelnodexSeek.dll", "clsSeek")
     myLib.InjukSearch(pelnodexModCommon.modCommon.WSREC, pelnodexModCommon.modCommon.myCon, "", dRec)
+    If Trim(dRec) = "" Then Exit Sub
     ' The first 8 characters hold the chart number, and the name starts at character 11.
     txtChart.Text = Microsoft.VisualBasic.Left(dRec, 8)
     txtSuname.Text = Mid(dRec, 11)

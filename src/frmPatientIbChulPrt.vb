@@ -393,6 +393,7 @@ ExitSub:
 
         SQL = DllReflection("pelnodexSeek.dll", "clsSeek")
         SQL.InjukSearch(WSREC, myCon, "", Result)
+        If Trim(Result) = "" Then Exit Sub
         ' Result holds the chart in its first eight characters and the name from the eleventh
         ' character on.
         txtChart.Text = Microsoft.VisualBasic.Left(Result, 8) : lblSuname.Text = Mid(Result, 11)
