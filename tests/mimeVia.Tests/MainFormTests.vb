@@ -335,6 +335,8 @@ Public Class MainFormTests
             Dim Lines = Enumerable.Range(0, .RowCount).Select(Function(r) .Cells(r, 1).Text & "|" & .Cells(r, 5).Text).ToList()
             Assert.Contains("00000002|1,200", Lines)
             Assert.Contains("00001|50,000", Lines)
+            ' Four groups of heading, titles, lines and closing row, with no padding between them.
+            Assert.Equal(17, .RowCount)
         End With
     End Sub
 
@@ -381,6 +383,21 @@ Public Class MainFormTests
         Assert.Equal("2", Scalar("SELECT COUNT(*) FROM gcj WHERE gcj_chart = '00000001' AND gcj_ymd = '20261214' AND gcj_gubun = '2' AND gcj_dc = '0'"))
         Assert.Equal(Color.Blue, F.sprData.Sheets(0).Rows(0).ForeColor)
         Assert.Equal("00000002", F.txtChart.Text)
+        ' A completed patient ("U") is not saved through 다음 either, and the message says why.
+        Exec("INSERT INTO pel_setting (setting_key, setting_value) VALUES ('간식비.완료환자체크', 'Y') ON DUPLICATE KEY UPDATE setting_value = 'Y'")
+        Exec("INSERT INTO pel_pstatus (ps_chart, ps_kind, ps_symd, ps_flag) VALUES ('00000002', '1', '20261201', 'U')")
+        Try
+            BaseListR.Load()
+            Type(F.EntrySheet, 0, 0, "2")
+            Dim Said = Messages.Count
+            F.cmdNext.PerformClick()
+            Pump(20)
+            Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj WHERE gcj_chart = '00000002' AND gcj_ymd = '20261214'"))
+            Assert.Equal(Said + 1, Messages.Count)
+        Finally
+            Exec("DELETE FROM pel_setting WHERE setting_key = '간식비.완료환자체크'")
+            BaseListR.Load()
+        End Try
     End Sub
 
     <Fact>

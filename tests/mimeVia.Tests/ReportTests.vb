@@ -120,6 +120,12 @@ Public Class ReportTests
         Dim s = f.sprDD.Sheets(0)
         Assert.Equal({"3,000", "1,200", "3,000", "7,200", "72,000"}, Cells(s, -2).Skip(5).ToArray())
         Assert.Equal("68,800", Cells(s, -1)(9))
+        ' The chart typed without its leading zeros lists and balances the same patient.
+        Dim Listed = s.RowCount
+        f.txtChart.Text = "1"
+        f.cmdOK.PerformClick()
+        Assert.Equal(Listed, s.RowCount)
+        Assert.Equal("68,800", Cells(s, -1)(9))
     End Sub
 
     <Fact>

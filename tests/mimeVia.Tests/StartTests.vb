@@ -74,4 +74,14 @@ Public Class StartTests
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcjm WHERE gcjm_indate = ''"))
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj g LEFT JOIN gcjm m ON m.gcjm_ymd = g.gcj_ymd AND m.gcjm_gubun = g.gcj_gubun AND m.gcjm_num = g.gcj_num WHERE m.gcjm_chart IS NULL"))
     End Sub
+
+    <Fact>
+    Public Sub J2_RenumberedRowFollowsTheDaysHighestNumber()
+        ' Charts 11-20 hold the numbers 1-10 on the 6th, so the old row of chart 3 takes 11.
+        Exec("INSERT INTO gcj (gcj_chart, gcj_ibymd, gcj_gubun, gcj_ymd, gcj_dup, gcj_num, gcj_indate) VALUES " &
+             String.Join(",", Enumerable.Range(1, 10).Select(Function(n) $"('{10 + n:00000000}', '20260101', '2', '20260306', 1, '{n}', '20260306090000')")) &
+             ", ('00000003', '20260101', '2', '20260306', 1, '', '')")
+        Assert.True(Start("admin"))
+        Assert.Equal("11", Scalar("SELECT gcj_num FROM gcj WHERE gcj_chart = '00000003'"))
+    End Sub
 End Class
