@@ -170,8 +170,8 @@ Partial Public Class frmFENBETRAMain
             For Each row As DataRow In dt.Rows
                 Dim money As Double = row("kumak")
                 ' Only the values "1" and "2" are placed on the calendar.
-                Dim boho As String = Trim(row("gcj_gubun") & "")
-                tupleList.Add(Tuple.Create(Trim(row("gcj_ymd") & ""), boho, money))
+                Dim gubun As String = Trim(row("gcj_gubun") & "")
+                tupleList.Add(Tuple.Create(Trim(row("gcj_ymd") & ""), gubun, money))
             Next
         End If
 
