@@ -254,15 +254,15 @@ Partial Public Class frmFENBETRAMain
 
     Private Sub CurJunGaesan()
         With EntrySheet.ActiveSheet 
-            Dim j As single
+            Dim SumAmt As single
             For i as integer = 0 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data) Step 1
                 
                 If .Rows(i).Visible AndAlso trim(.Cells(i, 4).Value) <> "" Then
-                    j += CSng(.Cells(i, 4).Value)
+                    SumAmt += CSng(.Cells(i, 4).Value)
                 End If
 
             Next i
-            txtDsum.Text = format(j, "###,###,###,###")
+            txtDsum.Text = format(SumAmt, "###,###,###,###")
 
         End With
     End Sub
@@ -370,13 +370,13 @@ Partial Public Class frmFENBETRAMain
     private Sub txtGsmSearch_Keydown(sender As Object, e As KeyEventArgs) Handles txtGsmSearch.KeyDown
         If e.KeyCode <> Windows.Forms.Keys.Enter Then Exit Sub
 
-        Dim ReVal as string = Trim(txtGsmSearch.Text), ReVal1 as string = Trim(cmbGsm.text)
+        Dim SearchText as string = Trim(txtGsmSearch.Text), SearchKind as string = Trim(cmbGsm.text)
 
-        Select CASE ReVal1
+        Select CASE SearchKind
             Case "코드"
-                IF IsNumeric(ReVal) Then
-                    ReVal = Format(val(ReVal), "00000000")
-                    txtGsmSearch.text = ReVal
+                IF IsNumeric(SearchText) Then
+                    SearchText = Format(val(SearchText), "00000000")
+                    txtGsmSearch.text = SearchText
                 End If
                 txtGsmSearch.ImeMode = ImeMode.Alpha
                 SpreadSeek(sprGsm2, 0, txtGsmSearch.text,True,True)
