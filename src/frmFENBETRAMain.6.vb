@@ -27,9 +27,9 @@ Partial Public Class frmFENBETRAMain
                     sprGsmQuery(1, gr)
                 End If
             Case 2 '간식비 통계조회
-                Dim ChartCode As String = ""
-                Dim GsuCode As String = ""
-                KtQuery(ChartCode, GsuCode, lbxGsm)
+                Dim KtCode As String = ""
+                Dim KtMyung As String = ""
+                KtQuery(KtCode, KtMyung, lbxGsm)
                 ' Needs at least one item in cmbGsm, because setting index 0 on an empty combo box
                 ' throws.
                 cmbGsm.SelectedIndex = 0
@@ -57,7 +57,7 @@ Partial Public Class frmFENBETRAMain
         Dim dgubun As gcjRecord = Nothing
         Dim Dt As DataTable
         Dim Sql As String
-        Dim ColSp As String = ""
+        Dim GroupLine As String = ""
         Dim Line As String = ""
         Dim SumAmt As Double = 0
         Dim i As Integer
@@ -124,11 +124,11 @@ Partial Public Class frmFENBETRAMain
                     ' A new group starts whenever the date or the deposit/payment kind changes.
                     ' Because of the sort order, a date's deposits always come before its
                     ' payments.
-                    If Line <> ColSp Then '첫줄
+                    If Line <> GroupLine Then '첫줄
                         ' A group whose amounts add up to zero gets no closing row.
                         If SumAmt <> 0 Then LinePrint()
 
-                        ColSp = Line
+                        GroupLine = Line
 
                         ' Rows are added 100 at a time as the cursor nears the end, and the unused
                         ' tail is trimmed after the loop.
@@ -257,7 +257,6 @@ Partial Public Class frmFENBETRAMain
         End With
     End Function
     Private Sub sprGsm_CellClick(sender As Object, e As CellClickEventArgs) Handles sprGsm.CellClick
-        Dim ColumnNum As Integer
         ' Only header clicks are handled here. A right-click opens the code or name filter box,
         ' and other buttons sort, but only on the "코드별" sheet.
         If e.ColumnHeader = False Then Exit Sub
@@ -266,8 +265,7 @@ Partial Public Class frmFENBETRAMain
         If e.Button = Windows.Forms.MouseButtons.Right Then
             Select Case sprGsm.ActiveSheetIndex
                 Case 0
-                    ColumnNum = e.Column
-                    Select Case ColumnNum
+                    Select Case e.Column
                         Case 0
                             txtGsmMyung.Visible = False
                             txtGsmCode.Text = ""
@@ -334,7 +332,7 @@ Partial Public Class frmFENBETRAMain
     End Sub
 
     Private Sub sprCal_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprCal.CellDoubleClick
-        Dim gubun As Integer
+        Dim DayRow As Integer
         Dim Dat As Integer
 
         e.Cancel = True
@@ -342,23 +340,23 @@ Partial Public Class frmFENBETRAMain
         ' block, so rows 3 to 5 all read row 3. Rows outside 0 to 17 fall back to row 0.
         Select Case e.Row
             Case 0, 1, 2
-                gubun = 0
+                DayRow = 0
             Case 3, 4, 5
-                gubun = 3
+                DayRow = 3
             Case 6, 7, 8
-                gubun = 6
+                DayRow = 6
             Case 9, 10, 11
-                gubun = 9
+                DayRow = 9
             Case 12, 13, 14
-                gubun = 12
+                DayRow = 12
             Case 15, 16, 17
-                gubun = 15
+                DayRow = 15
         End Select
 
         With sprCal.ActiveSheet
             ' Blank or non-day cells are ignored.
-            If IsNumeric(.Cells(gubun, .ActiveColumnIndex).Value) = True Then
-                Dat = .Cells(gubun, .ActiveColumnIndex).Value
+            If IsNumeric(.Cells(DayRow, .ActiveColumnIndex).Value) = True Then
+                Dat = .Cells(DayRow, .ActiveColumnIndex).Value
                 ' Keeps the current year and month and replaces only the day.
                 dtiYmd.Value = Format(dtiYmd.Value, "yyyy-MM") & "-" & Dat
             End If
@@ -445,8 +443,7 @@ Partial Public Class frmFENBETRAMain
             txtSibYmd.Visible = False
 
             If sprData.ActiveSheetIndex = 0 Then
-                Dim intColumn As Integer = e.Column
-                Select Case intColumn
+                Select Case e.Column
                     Case 1
                         txtSbs.Text = ""
                         txtSbs.Visible = True
@@ -504,22 +501,22 @@ Partial Public Class frmFENBETRAMain
 
     Sub CSumCheck()
         Dim Dt As DataTable
-        Dim Err As String
+        Dim Sql As String
         Dim FDang As Double
         Dim Amt As Double
-        Dim ScrollBars As Double
+        Dim DSum As Double
         Dim Chart As String = txtChart.Text
         Dim strGsmDate As String = Format(dtiYmd.Value, "yyyyMMdd")
 
         Dim IbYmd As String = Replace(txtIbYmd.Text, "-", "")
 
         ' IFNULL makes a date with no deposits return 0 instead of a null.
-        Err = " SELECT IFNULL(SUM(gcj_kumak), 0) FROM gcj "
-        Err += " WHERE gcj_chart = '" & MySqlHelper.EscapeString(Chart) & "' "
-        Err += " AND gcj_ymd = '" & strGsmDate & "' "
-        Err += " AND gcj_gubun = '1' "
-        Err += " AND gcj_dc <> '1' "
-        Dt = My_SELECT(myCon, Err, WSREC.DBDir)
+        Sql = " SELECT IFNULL(SUM(gcj_kumak), 0) FROM gcj "
+        Sql += " WHERE gcj_chart = '" & MySqlHelper.EscapeString(Chart) & "' "
+        Sql += " AND gcj_ymd = '" & strGsmDate & "' "
+        Sql += " AND gcj_gubun = '1' "
+        Sql += " AND gcj_dc <> '1' "
+        Dt = My_SELECT(myCon, Sql, WSREC.DBDir)
         If Dt.Rows.Count > 0 Then
             Amt = Dt.Rows(0).Item(0)
         End If
@@ -533,16 +530,16 @@ Partial Public Class frmFENBETRAMain
         End If
 
         If IsNumeric(txtDsum.Text) = True Then
-            ScrollBars = txtDsum.Text
+            DSum = txtDsum.Text
         Else
-            ScrollBars = 0
+            DSum = 0
         End If
 
 
         ' Balance = previous balance + deposits on the selected date − payments. For example,
         ' 10,000 + 5,000 − 3,000 gives "12,000". With the "#,###" format a zero result shows as an
         ' empty box and a negative one as "-2,000".
-        txtCsum.Text = Format(FDang + Amt - ScrollBars, "#,###")
+        txtCsum.Text = Format(FDang + Amt - DSum, "#,###")
     End Sub
 
     ''' <summary>
