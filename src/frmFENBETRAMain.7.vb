@@ -394,11 +394,11 @@ Partial Public Class frmFENBETRAMain
     End Sub
 
     Private Sub txtChart_DoubleClick(sender As Object, e As EventArgs) Handles txtChart.DoubleClick
-        Dim AAA As Object
+        Dim SeekLib As Object
 
-        AAA = DllReflection("pelnodexSeek.dll", "clsSeek")
+        SeekLib = DllReflection("pelnodexSeek.dll", "clsSeek")
         Dim Recode As String = ""
-        AAA.InjukSearch(WSREC, myCon, "차트", Recode)
+        SeekLib.InjukSearch(WSREC, myCon, "차트", Recode)
         ' Only the first 8 characters of the search result are used as the chart number.
         Recode = Strings.Left(Recode, 8)
         If Trim(Recode) = "" Then Exit Sub
