@@ -10,7 +10,7 @@ Partial Public Class frmFENBETRAMain
     ''' header with the memo. Returns True only when the header was saved.
     ''' </summary>
     Private Function GcjSave(GcjR As modFENBETRA.gcjRecord) As Boolean
-        Dim GroupEx = False
+        Dim HasItem = False
         GcjSave = False
         ' Dup is looked up once before the loop; each new row below looks it up again before its
         ' insert.
@@ -72,13 +72,13 @@ Partial Public Class frmFENBETRAMain
                     Else
                         modFENBETRA.Gcj_Update_Query(GcjR, .Rows(I).Visible)
                     End If
-                    GroupEx = True
+                    HasItem = True
                 End If
             Next
 
             ' This reads as "memo not blank". The header is written when there is a memo or at
             ' least one item row; an empty grid with no memo saves nothing.
-            If Trim(txtChamgo.Text) = "" = False Or GroupEx = True Then
+            If Trim(txtChamgo.Text) = "" = False Or HasItem = True Then
                 modFENBETRA.GcjmSave(GcjR, txtChamgo.Text)
                 GcjSave = True
             End If
@@ -135,14 +135,14 @@ Partial Public Class frmFENBETRAMain
         rtnMsg = pelnodexModCommon.PStatusData.GetCheckMsg(CurrentUser, chart, "1", ymd)
         ' The first character of the status message decides the result. "U" blocks only a save;
         ' "N" blocks any kind.
-        Dim rNo = Strings.Left(rtnMsg, 1)?.Trim()
+        Dim statusFlag = Strings.Left(rtnMsg, 1)?.Trim()
 
         Dim ShowErrAction = Sub() If showErrMessage Then Msg(rtnMsg)
-        If kind = "저장" AndAlso rNo = "U" Then
+        If kind = "저장" AndAlso statusFlag = "U" Then
             ' 완료된 환자입니다.!!! 수정?
             ShowErrAction()
             Return True
-        ElseIf rNo = "N" Then
+        ElseIf statusFlag = "N" Then
             ShowErrAction()
             Return True
         End If
@@ -154,11 +154,11 @@ Partial Public Class frmFENBETRAMain
 
         ' Both tabs build the same list, so the completion check and the save below work for one
         ' patient or a group.
-        Dim searchList As New List(Of modFENBETRA.gcjRecord)
+        Dim saveList As New List(Of modFENBETRA.gcjRecord)
 
         Select Case tabGroup.SelectedTabIndex
             Case 0
-                searchList.Add(New modFENBETRA.gcjRecord With {.Chart = Trim(txtChart.Text), .IbYmd = Replace(txtIbYmd.Text, "-", "")})
+                saveList.Add(New modFENBETRA.gcjRecord With {.Chart = Trim(txtChart.Text), .IbYmd = Replace(txtIbYmd.Text, "-", "")})
             Case 1
                 With sprGroup.Sheets(0)
                     If .RowCount = 0 Then
@@ -171,7 +171,7 @@ Partial Public Class frmFENBETRAMain
                             ' The group sheet holds the admission date in column 2 with dashes,
                             ' which are removed.
                             Dim ibymd As String = Replace(.Cells(I, 2).Value, "-", "")
-                            searchList.Add(New modFENBETRA.gcjRecord With {.Chart = chart, .IbYmd = ibymd})
+                            saveList.Add(New modFENBETRA.gcjRecord With {.Chart = chart, .IbYmd = ibymd})
                         End If
                     Next I
                 End With
@@ -179,7 +179,7 @@ Partial Public Class frmFENBETRAMain
 
         ' Every patient is checked before anything is written. One completed patient in a group
         ' stops the whole save, so no group is half saved.
-        For Each item In searchList
+        For Each item In saveList
             If Is완료환자(item.Chart, kind:="저장") Then
                 Dim w = pelnodexModCommon.WjData.GetModel(item.Chart, "wj_suname", Nothing, False)
                 Msg($"{w.suname}({item.Chart}) 차트는 완료된 환자입니다.!! 확인 후 다시 저장하세요.")
@@ -187,13 +187,13 @@ Partial Public Class frmFENBETRAMain
             End If
         Next
 
-        For Each item In searchList
+        For Each item In saveList
             Save(item.Chart, item.IbYmd)
         Next
         Clear()
 
         ' The list is refreshed around the first saved patient.
-        SprDataQuery("", "", sprData.ActiveSheetIndex, If(searchList.Count > 0, searchList(0).Chart, ""))
+        SprDataQuery("", "", sprData.ActiveSheetIndex, If(saveList.Count > 0, saveList(0).Chart, ""))
 
         Select Case True
             Case txtSsuname.Visible
@@ -384,21 +384,21 @@ Partial Public Class frmFENBETRAMain
     Private Sub tabGroup_SelectedTabChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs) Handles tabGroup.SelectedTabChanged
         Select Case tabGroup.SelectedTabIndex
             Case 0
-                CtrlEable(True)
+                CtrlEnable(True)
                 Me.Refresh()
             Case 1
-                CtrlEable(False)
+                CtrlEnable(False)
                 Clear()
                 stabSearch.SelectedTabIndex = 1
         End Select
     End Sub
 
 
-    Private Sub CtrlEable(Bool As Boolean)
-        cmdNext.Visible = Bool
-        cmdDelete.Visible = Bool
-        grbChamgo.Enabled = Bool
-        IbKumPanel.Enabled = Bool
+    Private Sub CtrlEnable(Enable As Boolean)
+        cmdNext.Visible = Enable
+        cmdDelete.Visible = Enable
+        grbChamgo.Enabled = Enable
+        IbKumPanel.Enabled = Enable
     End Sub
 
     Private Sub sprData_TextTipFetch(sender As Object, e As FarPoint.Win.Spread.TextTipFetchEventArgs) Handles sprData.TextTipFetch
