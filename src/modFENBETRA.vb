@@ -224,8 +224,8 @@ Module modFENBETRA
     Public Function ForeJangoGaesan(ByVal Chart As String, ByVal Ymd As String, Optional ByVal include_Dday As Boolean = False) As Decimal
         Dim BQ As String
         Dim DQ As DataTable
-        Dim D01 As Decimal = 0
-        Dim D02 As Decimal = 0
+        Dim DepositSum As Decimal = 0
+        Dim PaySum As Decimal = 0
 
         If Trim(Chart) = "" Then
             ForeJangoGaesan = 0
@@ -248,7 +248,7 @@ Module modFENBETRA
 
         DQ = ParamSelect(BQ, "@chart", Chart, "@ymd", Ymd)
 
-        If DQ.rows.count > 0 Then D01 = DQ.rows(0).Item(0)
+        If DQ.rows.count > 0 Then DepositSum = DQ.rows(0).Item(0)
 
         DQ = Nothing
 
@@ -264,11 +264,11 @@ Module modFENBETRA
 
         DQ = ParamSelect(BQ, "@chart", Chart, "@ymd", Ymd)
 
-        If DQ.rows.count > 0 Then D02 = DQ.rows(0).Item(0)
+        If DQ.rows.count > 0 Then PaySum = DQ.rows(0).Item(0)
 
         DQ = Nothing
 
-        ForeJangoGaesan = D01 - D02
+        ForeJangoGaesan = DepositSum - PaySum
     End Function
 
 
@@ -918,10 +918,9 @@ Module modFENBETRA
             Dim gRowCombo As FarPoint.Win.Spread.CellType.ComboBoxCellType = New FarPoint.Win.Spread.CellType.ComboBoxCellType
             Dim vList As List(Of String) = New List(Of String)
             For Each dr As DataRowView In dv
-                Dim drrrr As DataRow = dr.Row
                 ' gsmR is ByRef, so after this loop the caller's record holds the last candidate
                 ' in the list, not a chosen one.
-                gsmR = BuildGsmStructure(gsmR, drrrr)
+                gsmR = BuildGsmStructure(gsmR, dr.Row)
                 vList.Add(gsmR.Code & "_" & gsmR.Myung & "_" & gsmR.Gubun)
             Next
             gRowCombo.Items = vList.ToArray
@@ -1078,15 +1077,15 @@ Module modFENBETRA
     ''' </summary>
     Friend Function GetCheoriUser(ByVal gcjR As gcjRecord) As String
         Dim CheoriUser As String = ""
-        Dim niName As String = ""
+        Dim CheoriUserName As String = ""
         If gcjR.UpUser <> "" Then
             CheoriUser = gcjR.UpUser
         ElseIf gcjR.InUser <> "" Then
             CheoriUser = gcjR.InUser
         End If
         If CheoriUser <> "" Then
-            niName = userNameSeek(CheoriUser)
+            CheoriUserName = userNameSeek(CheoriUser)
         End If
-        GetCheoriUser = niName
+        GetCheoriUser = CheoriUserName
     End Function
 End Module
