@@ -12,8 +12,8 @@ Public Class SnackFeeDepositForm
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub frm간식비입금_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Dim ob As New frmFENBETRAMain
-        ob.CSumCheck()
+        Dim MainForm As New frmFENBETRAMain
+        MainForm.CSumCheck()
     End Sub
     Private Sub frm간식비입금_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Trim(txtChart.Text) = "" Then
@@ -71,12 +71,12 @@ Public Class SnackFeeDepositForm
         txtCheroriUser.Text = CheoriUser
     End Sub
     Private Sub ComboSet(Gubun As String, Optional inGubun As String = "")
-        Dim clsG As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
-        Dim CsRec101 As clsVarSetup.userRecord = Nothing
+        Dim KichoLib As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
+        Dim KichoUser As clsVarSetup.userRecord = Nothing
         Dim Query As String = ""
-        Dim Dr As DataTable
+        Dim dt As DataTable
 
-        CsRec101.ID = CurrentUser.ID
+        KichoUser.ID = CurrentUser.ID
 
         Select Case Gubun
             Case "입금구분"
@@ -87,12 +87,12 @@ Public Class SnackFeeDepositForm
                 Query += " WHERE LEFT(kt_code, 2) = '50' "
                 Query += " AND MID(kt_code, 3, 2) <> '00' "
                 Query += " ORDER BY kt_code ASC   "
-                Dr = My_SELECT(myCon, Query, WSREC.DBDir)
+                dt = My_SELECT(myCon, Query, WSREC.DBDir)
                 With cmbGubun
                     .Items.Clear()
-                    If Dr.Rows.Count > 0 Then
-                        For i As Integer = 0 To Dr.Rows.Count - 1
-                            Dim dataR As DataRow = Dr.Rows(i)
+                    If dt.Rows.Count > 0 Then
+                        For i As Integer = 0 To dt.Rows.Count - 1
+                            Dim dataR As DataRow = dt.Rows(i)
                             Dim code As String = CStr(dataR(0))
                             .Items.Add(code & " " & dataR(1))
                             If inGubun = code Then .SelectedIndex = i
@@ -101,16 +101,16 @@ Public Class SnackFeeDepositForm
                         If .Items.Count > 0 AndAlso .SelectedIndex = -1 Then .SelectedIndex = 0
                     Else
                         If Msg("기초자료에 기타코드등록의 50번에 간식비영수증항목코드를 등록하세요.!!!" & vbNewLine & "지금 등록 하시겠습니까?", vbYesNo, 1, "") = DialogResult.Yes Then
-                            If Not authReadFromID(CsRec101, "기타코드등록", True) Then Exit Select
-                            clsG.Kt(WSREC, myCon, "50", "Y", CsRec101)
-                            clsG = Nothing
+                            If Not authReadFromID(KichoUser, "기타코드등록", True) Then Exit Select
+                            KichoLib.Kt(WSREC, myCon, "50", "Y", KichoUser)
+                            KichoLib = Nothing
                         End If
                         ' With no item codes the dialog is closed after the prompt. The list is
                         ' not reloaded here.
                         Call Close()
                     End If
                 End With
-                Dr = Nothing
+                dt = Nothing
             Case "관계"
                 With cmbKwange
                     .Items.Clear()
@@ -287,13 +287,13 @@ Public Class SnackFeeDepositForm
     ''' selected.
     ''' </summary>
     Private Sub DepositHeaderLabel_Click(sender As Object, e As EventArgs) Handles DepositHeaderLabel.Click
-        Dim clsG As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
-        Dim CsRec101 As clsVarSetup.userRecord = Nothing
-        CsRec101.ID = CurrentUser.ID
-        If Not authReadFromID(CsRec101, "기타코드등록", True) Then Exit Sub
-        clsG.Kt(WSREC, myCon, "50", "Y", CsRec101)
+        Dim KichoLib As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
+        Dim KichoUser As clsVarSetup.userRecord = Nothing
+        KichoUser.ID = CurrentUser.ID
+        If Not authReadFromID(KichoUser, "기타코드등록", True) Then Exit Sub
+        KichoLib.Kt(WSREC, myCon, "50", "Y", KichoUser)
         Call ComboSet("입금구분")
-        clsG = Nothing
+        KichoLib = Nothing
     End Sub
     ''' <summary>
     ''' The entry is saved before the print right is checked, so a user without that right saves
@@ -385,11 +385,11 @@ Public Class SnackFeeDepositForm
             Call clsPd.myDrawBox(50, 00, 50, 100)      '커팅라인
 
             ' This drops the code and the space, so "03 간식" gives "간식".
-            Dim G As String = Mid(Me.cmbGubun.Text, 3)?.Trim()
-            If G = "" Then G = "간식"
+            Dim GubunName As String = Mid(Me.cmbGubun.Text, 3)?.Trim()
+            If GubunName = "" Then GubunName = "간식"
 
             Call clsPd.Font("굴림", 20, FontStyle.Regular, GraphicsUnit.Point, 1, False)
-            Call clsPd.myCelText($"{G} 영수증", 6 + X, 10, 44 + X, 20, "c", 0, 0, Nothing, -1, False, 0.45)
+            Call clsPd.myCelText($"{GubunName} 영수증", 6 + X, 10, 44 + X, 20, "c", 0, 0, Nothing, -1, False, 0.45)
 
             Call clsPd.Font("돋움", 12, FontStyle.Regular, GraphicsUnit.Point, 1, False)
             Call clsPd.myCelText(Gubun, 36 + X, 18, 44 + X, 22, "r", 0, 0, Nothing, -1, False, 0.45) '종류
@@ -431,8 +431,7 @@ Public Class SnackFeeDepositForm
             Call clsPd.myCelText($"발 행 일 자 : {Format(ProcessDateInput.Value, "yyyy년 MM월 dd일")}", 6 + X, 68, 44 + X, 74, "L", 57, 0, Nothing, -1, False, 0.45)
 
         Catch ex As Exception
-            Dim Str As String = "간식입금 영수증 그리기 관련"
-            Call ErrLog2(Str & " - " & ex.Message, True)
+            Call ErrLog2("간식입금 영수증 그리기 관련 - " & ex.Message, True)
         End Try
         clsPd = Nothing
     End Sub
@@ -452,21 +451,21 @@ Public Class SnackFeeDepositForm
     ''' </summary>
     Private Sub ReceiptInfoSet(ByRef infoR As ReceiptInfoRecord)
         infoR.Chart = _depositRecord.Chart
-        Dim Dr As DataTable
+        Dim dt As DataTable
         ' Dashes are removed from the admission date before it is compared with it_ibymd.
-        Dim Ist As String = Replace(_depositRecord.IbYmd, "-", "")
+        Dim IbYmd As String = Replace(_depositRecord.IbYmd, "-", "")
         Dim Query As String = " SELECT it_bscode, it_suname, ch_yuhyung, ch_etc2, it_sex FROM it, ich "
         Query += " WHERE it_chart = ch_chart "
         Query += " AND it_ibymd =  ch_ibymd "
         ' Backslashes are escaped before quotes so the value stays one MySQL string literal.
         Query += " AND it_chart = '" & Replace(Replace(infoR.Chart, "\", "\\"), "'", "''") & "' "
-        Query += " AND it_ibymd = '" & Replace(Replace(Ist, "\", "\\"), "'", "''") & "' "
+        Query += " AND it_ibymd = '" & Replace(Replace(IbYmd, "\", "\\"), "'", "''") & "' "
         Query += " AND ch_jabo = 0 "
 
-        Dr = My_SELECT(myCon, Query, WSREC.DBDir)
+        dt = My_SELECT(myCon, Query, WSREC.DBDir)
 
-        If Dr.Rows.Count > 0 Then
-            With Dr.Rows(0)
+        If dt.Rows.Count > 0 Then
+            With dt.Rows(0)
                 If Trim(CStr(.Item("it_bscode") & "")) <> "" Then
                     infoR.Dong = Strings.Left(CStr(.Item("it_bscode") & ""), 3) & " 병 동"
                 End If
