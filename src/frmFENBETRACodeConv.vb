@@ -403,16 +403,16 @@ Public Class frmFENBETRACodeConv
   End Sub
 
   Private Sub txtChart_KeyDown(sender As Object, e As KeyEventArgs) Handles txtChart.KeyDown
-    Dim SelStr As String, OutChart As String = ""
+    Dim SelStr As String, OutSuname As String = ""
     Select Case e.KeyCode
       Case Keys.Enter
         SelStr = Trim(txtChart.Text)
         If Trim(SelStr) <> "" Then
           ' Numeric input is padded to eight digits before lookup.
           If IsNumeric(SelStr) = True Then SelStr = Format(Val(SelStr), "00000000")
-          If modFENBETRA.WjSeek(SelStr, OutChart) = True Then
+          If modFENBETRA.WjSeek(SelStr, OutSuname) = True Then
             txtChart.Text = Trim(SelStr)
-            txtSuname.Text = OutChart
+            txtSuname.Text = OutSuname
           Else
             txtChart.Text = ""
             txtSuname.Text = ""
@@ -423,12 +423,11 @@ Public Class frmFENBETRACodeConv
 
   Private Sub Print(Optional Preview As Boolean = False, Optional ShowPrtDialog As Boolean = False)
     Dim Title As String, SubTitle As String
-    Dim cnt As Integer, i As Integer
+    Dim i As Integer
     pelnodexModComSpread.modComSpread.PrtWidth(sprConvList) = True
     ' One width for each of the nine list columns. These widths stay on the grid after printing.
     Dim PrtColWidth() As Integer = {75, 75, 90, 75, 75, 100, 37, 80, 100}
-    cnt = UBound(PrtColWidth)
-    For i = 0 To cnt
+    For i = 0 To UBound(PrtColWidth)
       sprConvList.Sheets(0).SetColumnWidth(i, PrtColWidth(i))
     Next i
     Title = "< 간식코드변환내역 >"
