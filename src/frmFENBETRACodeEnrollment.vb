@@ -273,7 +273,7 @@ Public Class frmFENBETRACodeEnrollment
     Private Sub Save()
         Dim gsmR As gsmRecord
         Dim sSql As String, Result As DialogResult, sName As String
-        Dim sCode As String, ymd1 As String, ymd2 As String, JungjiYmd As String
+        Dim sCode As String, EndYmd As String, StartYmd As String, JungjiYmd As String
 
         gsmR = New gsmRecord
         gsmR.Code = txtCode.Text
@@ -318,12 +318,12 @@ Public Class frmFENBETRACodeEnrollment
         gsmR.eYmd = Replace(dtiEymd.Text, "-", "")
         gsmR.Jungji = Replace(dtiJungji.Text, "-", "")
 
-        ymd1 = gsmR.eYmd
-        ymd2 = gsmR.sYmd
-        If ymd1 <> "" Then
+        EndYmd = gsmR.eYmd
+        StartYmd = gsmR.sYmd
+        If EndYmd <> "" Then
             ' Dates are compared as yyyyMMdd text. This orders correctly only because both are
             ' eight digits. The end may equal the start.
-            If ymd2 > ymd1 Then
+            If StartYmd > EndYmd Then
                 Msg("죵료일자가 시작일자보다 크거나 같아야 합니다.", MessageBoxButtons.OK, 1, "")
 
                 dtiEymd.Focus()
@@ -335,7 +335,7 @@ Public Class frmFENBETRACodeEnrollment
         If JungjiYmd <> "" Then
             ' The stop date must be strictly later than the start. An empty stop date skips the
             ' check.
-            If ymd2 >= JungjiYmd Then
+            If StartYmd >= JungjiYmd Then
                 Msg("중지일자가 시작일자보다 커야 합니다.", MessageBoxButtons.OK, 1, "")
 
                 dtiJungji.Focus()
@@ -507,21 +507,20 @@ Public Class frmFENBETRACodeEnrollment
         txtCode.Focus()
     End Sub
     Private Sub lblKt50_Click(sender As Object, e As EventArgs) Handles lblKt50.Click
-        Dim obj As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
+        Dim KichoLib As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
         Dim uidr As New pelnodexVarSetup.clsVarSetup.userRecord
         uidr.ID = CurrentUser.ID
         If authReadFromID(uidr, "기타코드등록", True) = False Then Exit Sub
 
         ' Opens maintenance of other codes for group "50", where categories are kept, then reloads
         ' the category combo so new entries show at once.
-        obj.Kt(WSREC, myCon, "50", "Y", uidr)
+        KichoLib.Kt(WSREC, myCon, "50", "Y", uidr)
         '코드 가져오는 함수 호출
-        Dim tmpstr As String = ""
-        KtQuery(tmpstr, "", Me.cmbGubun)
+        KtQuery("", "", Me.cmbGubun)
 
         ' The other module is reached by late binding through Object, so the call to Kt is only
         ' resolved at run time.
-        obj = Nothing
+        KichoLib = Nothing
 
 
     End Sub
@@ -564,7 +563,7 @@ Public Class frmFENBETRACodeEnrollment
     End Sub
     Private Sub dtiJungji_ButtonCustomClick(sender As Object, e As EventArgs) Handles dtiJungji.ButtonCustomClick
         ' The minimum Date is what Clear also uses for "no stop date".
-        dtiJungji.Value = #12:00:00 AM#
+        dtiJungji.Value = Date.MinValue
     End Sub
     Private Sub spr_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) Handles sprGsm.ButtonClicked
         Dim sheet As SheetView = sprGsm.ActiveSheet
@@ -621,7 +620,7 @@ Public Class frmFENBETRACodeEnrollment
 
         dtiSymd.Value = Date.Now
         dtiEymd.Value = "9999-12-31"
-        dtiJungji.Value = #12:00:00 AM#
+        dtiJungji.Value = Date.MinValue
         txtCode.Focus()
 
         sprSub.Sheets(0).RowCount = 0
