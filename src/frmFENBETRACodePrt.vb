@@ -62,8 +62,8 @@ Public Class frmFENBETRACodePrt
     End Sub
 
     Private Sub cmdOk_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
-        Dim wh As New gsmRecord
-        Dim R As DataTable
+        Dim gsmR As New gsmRecord
+        Dim Dt As DataTable
         Dim Sql As String
         Dim gubun As String = ""
         Dim code0 As String = ""
@@ -116,42 +116,42 @@ Public Class frmFENBETRACodePrt
                 End If
             End If
             Sql = Sql & " ORDER BY gsm_code ASC "
-            R = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sql, WSREC.DBDir)
+            Dt = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sql, WSREC.DBDir)
 
             '--> 출력 시작
             With spr.Sheets(0)
                 ' Clears earlier results first, so a failed query leaves the grid empty.
                 .RowCount = 0
-                If R.Rows.Count > 0 Then
+                If Dt.Rows.Count > 0 Then
                     ' Sized once to the result count so every row index written below stays in
                     ' range.
-                    .RowCount = R.Rows.Count
-                    For Each RR As DataRow In R.Rows
-                        wh.Code = RR("gsm_code") & ""
-                        wh.Myung = RR("gsm_myung") & ""
-                        wh.Su = RR("gsm_su")
-                        wh.Danga = RR("gsm_danga")
-                        wh.Gubun = RR("gsm_gubun") & ""
-                        wh.sYmd = RR("gsm_symd") & ""
-                        wh.eYmd = RR("gsm_eymd") & ""
-                        wh.Chamgo = RR("gsm_chamgo") & ""
+                    .RowCount = Dt.Rows.Count
+                    For Each dR As DataRow In Dt.Rows
+                        gsmR.Code = dR("gsm_code") & ""
+                        gsmR.Myung = dR("gsm_myung") & ""
+                        gsmR.Su = dR("gsm_su")
+                        gsmR.Danga = dR("gsm_danga")
+                        gsmR.Gubun = dR("gsm_gubun") & ""
+                        gsmR.sYmd = dR("gsm_symd") & ""
+                        gsmR.eYmd = dR("gsm_eymd") & ""
+                        gsmR.Chamgo = dR("gsm_chamgo") & ""
 
                         sGubun = ""
-                        .Cells(rNo, 0).Value = wh.Code
-                        .Cells(rNo, 1).Value = wh.Myung
-                        KtQuery(wh.Gubun, sGubun, Nothing)
+                        .Cells(rNo, 0).Value = gsmR.Code
+                        .Cells(rNo, 1).Value = gsmR.Myung
+                        KtQuery(gsmR.Gubun, sGubun, Nothing)
                         .Cells(rNo, 2).Value = sGubun
-                        .Cells(rNo, 3).Value = wh.Su
+                        .Cells(rNo, 3).Value = gsmR.Su
 
                         ' Shows the price with thousands separators and no decimals, for example
                         ' 12345.6 becomes "12,346".
-                        .Cells(rNo, 4).Value = String.Format("{0:N0}", wh.Danga)
+                        .Cells(rNo, 4).Value = String.Format("{0:N0}", gsmR.Danga)
 
                         ' Dates stored as eight digits are shown with dashes, for example 12345678
                         ' becomes "1234-56-78". Any other length leaves the cell blank.
-                        If Len(wh.sYmd) = 8 Then .Cells(rNo, 5).Value = Format(Val(wh.sYmd), "0000-00-00")
-                        If Len(wh.eYmd) = 8 Then .Cells(rNo, 6).Value = Format(Val(wh.eYmd), "0000-00-00")
-                        .Cells(rNo, 7).Value = wh.Chamgo
+                        If Len(gsmR.sYmd) = 8 Then .Cells(rNo, 5).Value = Format(Val(gsmR.sYmd), "0000-00-00")
+                        If Len(gsmR.eYmd) = 8 Then .Cells(rNo, 6).Value = Format(Val(gsmR.eYmd), "0000-00-00")
+                        .Cells(rNo, 7).Value = gsmR.Chamgo
                         rNo += 1
                     Next
                 End If
@@ -161,7 +161,7 @@ Public Class frmFENBETRACodePrt
             ErrLog2("간식코드검색 관련 - " & ex.Message, True)
         End Try
 
-        R = Nothing
+        Dt = Nothing
 
     End Sub
 
@@ -175,8 +175,8 @@ Public Class frmFENBETRACodePrt
 
     Private Sub Print(Optional Preview As Boolean = False, Optional ShowPrtDialog As Boolean = False)
 
-        Dim strFooter As String = ""
-        Dim strHeader As String
+        Dim strSubTitle As String = ""
+        Dim strTitle As String
 
         Dim ColWidthPrt() As Integer
 
@@ -189,17 +189,17 @@ Public Class frmFENBETRACodePrt
             spr.Sheets(0).SetColumnWidth(i, ColWidthPrt(i))
         Next
 
-        strHeader = "< 간 식 비 코 드 출 력 >"
+        strTitle = "< 간 식 비 코 드 출 력 >"
 
         If Not chkAll.Checked Then
             If optHang.Checked Then
-                strFooter = "항목 : " & cmbHang.Text
+                strSubTitle = "항목 : " & cmbHang.Text
             ElseIf optCode.Checked Then
-                strFooter = "코드 : " & txtCode0.Text & "~" & txtCode1.Text
+                strSubTitle = "코드 : " & txtCode0.Text & "~" & txtCode1.Text
             End If
         End If
 
-        Call PrtSet(spr, strHeader, strFooter, "", "30,30,50,50,0.9,P", dtiYmd.Text, ShowPrtDialog, Preview, False)
+        Call PrtSet(spr, strTitle, strSubTitle, "", "30,30,50,50,0.9,P", dtiYmd.Text, ShowPrtDialog, Preview, False)
 
     End Sub
 
