@@ -411,8 +411,8 @@ Public Class frmFENBETRACodeStats
     ''' keeps its own chart and name. Example: Su 2/Kumak 1000 and Su 3/Kumak 1500 at price 500
     ''' become Su 5, Kumak 2500. The same code at two prices stays two rows.
     ''' </summary>
-    Private Function GetNewGcjList(ByVal gcjList As List(Of gcjRecord), ByVal dispChk As Integer) As List(Of gcjRecord)
-        If dispChk = 2 Then
+    Private Function GetNewGcjList(ByVal gcjList As List(Of gcjRecord), ByVal DisplayMode As Integer) As List(Of gcjRecord)
+        If DisplayMode = 2 Then
             Dim grps = From gcj In gcjList
                        Group By gcj.Ymd, gcj.Code, gcj.Danga
                        Into Group
@@ -426,7 +426,7 @@ Public Class frmFENBETRACodeStats
             Next
 
             Return NewList
-        ElseIf dispChk = 4 Then
+        ElseIf DisplayMode = 4 Then
             Dim grps = From gcj In gcjList
                        Group By gcj.Code, gcj.Danga
                            Into Group
