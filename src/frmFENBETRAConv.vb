@@ -51,7 +51,7 @@ Public Class frmFENBETRAConv
         Dim dt As DataTable
         Dim gcjR As gcjRecord = Nothing
         Dim TCnt As Integer
-        Dim ElseCnt As Integer
+        Dim DoneCnt As Integer
         Dim BackupDT As String = Format(Date.Now, "yyyyMMdd")
 
         pnlInfo.Text = "백업데이터 생성 중..."
@@ -129,10 +129,10 @@ Public Class frmFENBETRAConv
                     SQL &= " '" & EscapeSql(gcjR.Num) & "', '" & EscapeSql(gcjR.Etc1) & "', '" & EscapeSql(gcjR.Etc2) & "', '" & EscapeSql(gcjR.Etc3) & "', '" & EscapeSql(gcjR.SunapGubun) & "' )"
                     My_EXECUTE(myCon, SQL, "test")
 
-                    ElseCnt = ElseCnt + 1
+                    DoneCnt = DoneCnt + 1
                     ' TCnt is at least 1 inside this block. For example, 3 of 8 rows gives 37.5,
                     ' which CInt rounds to 38.
-                    bar.Value = CInt(ElseCnt / TCnt * 100) : bar.Text = CStr(CInt(ElseCnt / TCnt * 100)) & "%"
+                    bar.Value = CInt(DoneCnt / TCnt * 100) : bar.Text = CStr(CInt(DoneCnt / TCnt * 100)) & "%"
                 Next
             End If
             dt = Nothing
@@ -162,7 +162,7 @@ Public Class frmFENBETRAConv
         Dim gcjmR As gcjRecord = Nothing
 
         Dim TCnt As Integer
-        Dim ElseCnt As Integer
+        Dim DoneCnt As Integer
 
         bar.Value = 0 : bar.Text = "0%"
         pnlInfo.Text = "명단 구성 중..."
@@ -204,8 +204,8 @@ Public Class frmFENBETRAConv
                         modFENBETRA.Gcjm_Insert_Query(gcjmR, True)
                     End If
 
-                    ElseCnt = ElseCnt + 1
-                    bar.Value = CInt(ElseCnt / TCnt * 100) : bar.Text = CStr(CInt(ElseCnt / TCnt * 100)) & "%"
+                    DoneCnt = DoneCnt + 1
+                    bar.Value = CInt(DoneCnt / TCnt * 100) : bar.Text = CStr(CInt(DoneCnt / TCnt * 100)) & "%"
                 Next
             End If
         Catch ex As Exception
@@ -275,7 +275,7 @@ Public Class frmFENBETRAConv
         Dim gcjR As gcjRecord = Nothing
 
         Dim TCnt As Integer
-        Dim ElseCnt As Integer
+        Dim DoneCnt As Integer
         Dim Chart As String = ""
         Dim Ymd As String = ""
         Dim Num As String = "1"
@@ -385,8 +385,8 @@ Public Class frmFENBETRAConv
             ' this one.
             Chart = gcjR.Chart : Ymd = gcjR.Ymd
 
-            ElseCnt = ElseCnt + 1
-            bar.Value = CInt(ElseCnt / TCnt * 100) : bar.Text = CStr(CInt(ElseCnt / TCnt * 100)) & "% (" & Format(Val(gcjR.Ymd), "0000-00-00 / ") & gcjR.Chart & ")"
+            DoneCnt = DoneCnt + 1
+            bar.Value = CInt(DoneCnt / TCnt * 100) : bar.Text = CStr(CInt(DoneCnt / TCnt * 100)) & "% (" & Format(Val(gcjR.Ymd), "0000-00-00 / ") & gcjR.Chart & ")"
             Application.DoEvents()
         Next
 
