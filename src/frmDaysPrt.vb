@@ -41,7 +41,7 @@ Public Class frmDaysPrt
         FormloadChk = True
 
     End Sub
-    Public Function YearStr(Symd As String, Eymd As String) As String()
+    Public Function DayList(Symd As String, Eymd As String) As String()
 
         Dim Year As Integer, Month As Integer
         Dim DayCnt As Integer
@@ -156,7 +156,7 @@ Public Class frmDaysPrt
         ' added.
         Sheets.Columns.Count = 4
 
-        YmdY = YearStr(Symd, Eymd)
+        YmdY = DayList(Symd, Eymd)
 
         ' Adds one column per day after the four fixed ones, then six summary columns on the extra
         ' last pass. Example: three days give day columns 4 to 6 and summary columns 7 to 12, so
@@ -639,23 +639,19 @@ Cont1:
     End Sub
 
     Private Sub dtiSymd_ValueChanged(sender As Object, e As EventArgs) Handles dtiSymd.ValueChanged
-        Dim EDate As Date
         ' In totals mode the range is held to seven days: changing the start moves the end to
         ' start plus six.
         If sbtnGubun.Value = False Then
-            EDate = DateAdd("d", 6, dtiSymd.Value)
-            dtiEymd.Value = EDate
+            dtiEymd.Value = DateAdd("d", 6, dtiSymd.Value)
         End If
 
     End Sub
 
     Private Sub dtiEymd_ValueChanged(sender As Object, e As EventArgs) Handles dtiEymd.ValueChanged
-        Dim SDate As Date
         ' Moving the end past start plus six pulls the start back. The handler above then sets the
         ' same end again, so the round trip settles.
         If sbtnGubun.Value = False AndAlso dtiEymd.Value > DateAdd("d", 6, dtiSymd.Value) Then
-            SDate = DateAdd("d", -6, dtiEymd.Value)
-            dtiSymd.Value = SDate
+            dtiSymd.Value = DateAdd("d", -6, dtiEymd.Value)
         End If
     End Sub
 
