@@ -21,7 +21,7 @@ Public Class frmMonthIbChulPrt
 
         Dim selRecordSet As DataTable
 
-        Dim jucast, Symd, Eymd As String
+        Dim SQL, Symd, Eymd As String
         Dim recCnt, rowCnt, seekCnt As Integer
         Dim gcjRec As gcjRecord
         gcjRec = New gcjRecord
@@ -67,16 +67,16 @@ Public Class frmMonthIbChulPrt
             End If
 
             'gcj에 데이터가 있는 경우만( 시작일 이전에 거래가 있거나 또는 전 금액의 합이 0이 아닌경우)
-            jucast = " SELECT gcj_chart, gcj_suname FROM gcj, it "
-            jucast += " WHERE gcj_dc <> '1' "
-            jucast += " AND gcj_chart = it_chart "
-            jucast += " AND gcj_ibymd = it_ibymd "
+            SQL = " SELECT gcj_chart, gcj_suname FROM gcj, it "
+            SQL += " WHERE gcj_dc <> '1' "
+            SQL += " AND gcj_chart = it_chart "
+            SQL += " AND gcj_ibymd = it_ibymd "
             ' Only charts with gcj_ibymd on or before the end date are listed, one row per chart.
-            jucast = jucast & " AND gcj_ibymd <= '" & Eymd & "' "
-            jucast += " GROUP BY gcj_chart "
-            jucast += " ORDER BY gcj_chart ASC, gcj_ibymd DESC "
+            SQL = SQL & " AND gcj_ibymd <= '" & Eymd & "' "
+            SQL += " GROUP BY gcj_chart "
+            SQL += " ORDER BY gcj_chart ASC, gcj_ibymd DESC "
 
-            selRecordSet = My_SELECT(myCon, jucast, WSREC.DBDir)
+            selRecordSet = My_SELECT(myCon, SQL, WSREC.DBDir)
 
             ' With no rows the method exits before the buttons are disabled, leaving an empty
             ' grid.
@@ -173,21 +173,21 @@ Public Class frmMonthIbChulPrt
     Private Sub InOutKumak(Chart As String, Symd As String, Eymd As String, ByRef KumakR As KumakRecord)
         '기간동안 입출금내역을 구한다.
 
-        Dim jucast As String
+        Dim SQL As String
         Dim selRecSet As DataTable
 
         Dim gcjRec As gcjRecord
         gcjRec = New gcjRecord
 
-        jucast = " SELECT gcj_gubun, gcj_codegubun, IFNULL(SUM(gcj_kumak), 0) AS kumak FROM gcj "
-        jucast += " WHERE gcj_dc <> '1' "
-        jucast += " AND gcj_chart = '" & Chart & "' "
-        jucast += " AND gcj_ymd >=  '" & Symd & "' "
-        jucast += " AND gcj_ymd <=  '" & Eymd & "' "
+        SQL = " SELECT gcj_gubun, gcj_codegubun, IFNULL(SUM(gcj_kumak), 0) AS kumak FROM gcj "
+        SQL += " WHERE gcj_dc <> '1' "
+        SQL += " AND gcj_chart = '" & Chart & "' "
+        SQL += " AND gcj_ymd >=  '" & Symd & "' "
+        SQL += " AND gcj_ymd <=  '" & Eymd & "' "
         ' Grouping also by gcj_etc3 can return several rows for the same gubun and codegubun; the
         ' loop adds them all, so the sums stay whole.
-        jucast += " GROUP BY gcj_gubun, gcj_codegubun, gcj_etc3 "
-        selRecSet = My_SELECT(myCon, jucast, WSREC.DBDir)
+        SQL += " GROUP BY gcj_gubun, gcj_codegubun, gcj_etc3 "
+        selRecSet = My_SELECT(myCon, SQL, WSREC.DBDir)
         If selRecSet.Rows.Count = 0 Then
             selRecSet = Nothing
             Exit Sub
