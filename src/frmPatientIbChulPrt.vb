@@ -292,7 +292,7 @@ Public Class frmPatientIbChulPrt
                     End If
 
                     i += 1
-                    barSub.Value = CDbl(i / TotalRow) * 100
+                    barSub.Value = i / TotalRow * 100
                     tChart = Chart : tYmd = gcjR.Ymd
                 Next
 
@@ -389,10 +389,10 @@ ExitSub:
     End Sub
 
     Private Sub cmdSeek_Click(sender As Object, e As EventArgs) Handles cmdSeek.Click
-        Dim SQL As Object, Result As String = ""
+        Dim SeekLib As Object, Result As String = ""
 
-        SQL = DllReflection("pelnodexSeek.dll", "clsSeek")
-        SQL.InjukSearch(WSREC, myCon, "", Result)
+        SeekLib = DllReflection("pelnodexSeek.dll", "clsSeek")
+        SeekLib.InjukSearch(WSREC, myCon, "", Result)
         If Trim(Result) = "" Then Exit Sub
         ' Result holds the chart in its first eight characters and the name from the eleventh
         ' character on.
@@ -416,7 +416,7 @@ ExitSub:
     End Sub
 
     Private Sub txtChart_KeyDown(sender As Object, e As KeyEventArgs) Handles txtChart.KeyDown
-        Dim Chart As String, tS As String = ""
+        Dim Chart As String, Suname As String = ""
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -426,8 +426,8 @@ ExitSub:
                 ' Same eight-digit padding as cmdStart. An unknown chart clears both the box and
                 ' the name.
                 If IsNumeric(Chart) Then Chart = Format(Val(Chart), "00000000")
-                If WjSeek(Chart, tS) Then
-                    txtChart.Text = Trim(Chart) : lblSuname.Text = tS
+                If WjSeek(Chart, Suname) Then
+                    txtChart.Text = Trim(Chart) : lblSuname.Text = Suname
                 Else
                     txtChart.Text = "" : lblSuname.Text = ""
                 End If
