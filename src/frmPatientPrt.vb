@@ -406,21 +406,20 @@ Public Class frmPatientPrt
     End Sub
 
     Private Sub Print(Optional ByVal Preview As Boolean = False, Optional ByVal ShowPrtDialog As Boolean = False)
-        Dim FC As My.MySettings = New My.MySettings()
         Dim PrtTitle As String
         Dim PrtLHeader As String
         Dim sLeft, sRight As String
-        Dim PrtLFooter As String
+        Dim PrtNewLine As String
 
         PrtLHeader = ""
-        PrtLFooter = "/l/fz""10"" /n"
+        PrtNewLine = "/l/fz""10"" /n"
 
         modComSpread.PrtWidth(sprDD) = True
         ' These print widths replace the screen column widths on the sheet, and stay in effect
         ' after printing.
-        Dim S() As Integer = {85, 85, 310, 35, 90, 100, 100, 100, 150, 150}
-        For i = 0 To UBound(S)
-            sprDD.Sheets(0).SetColumnWidth(i, S(i))
+        Dim WidthArr() As Integer = {85, 85, 310, 35, 90, 100, 100, 100, 150, 150}
+        For i = 0 To UBound(WidthArr)
+            sprDD.Sheets(0).SetColumnWidth(i, WidthArr(i))
         Next
         PrtTitle = "< 환 자 별 내 역 출 력 >"
         sLeft = "♧기간 : " & Format(dtiSymd.Value, "yyyy년 MM월 dd일") & " ~ " & Format(dtiEymd.Value, "yyyy년 MM월 dd일")
@@ -430,7 +429,7 @@ Public Class frmPatientPrt
         Else
             sRight = ""
         End If
-        PrtLHeader = sLeft & PrtLFooter & Space(2) & "/l/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 ♧차트 : " & Trim(txtChart.Text) & Space(11) & "♧수진자명 : " & Trim(txtSuname.Text) & Space(11) & sRight
+        PrtLHeader = sLeft & PrtNewLine & Space(2) & "/l/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 ♧차트 : " & Trim(txtChart.Text) & Space(11) & "♧수진자명 : " & Trim(txtSuname.Text) & Space(11) & sRight
         modComSpread.PrtSet(sprDD, PrtTitle, PrtLHeader, "", "40,40,50,50,0.9,L", dtiYmd.Text, ShowPrtDialog, Preview, False)
     End Sub
 
