@@ -31,9 +31,9 @@ Public Class frmTheDayPrt
         Dim DB_CurrRecord As gcjRecord
         Dim Rs_S As DataTable, sSql As String, chSymd As String, chEymd As String
         Dim YmdOld As String = ""
-        Dim UpOld As String = ""
+        Dim GubunOld As String = ""
         Dim ChartOld As String = ""
-        Dim DayCount As Integer
+        Dim ReadCount As Integer
         Dim RowsCount As Integer
         Dim TongKumak As Double
         Dim DayKumak As Double
@@ -128,7 +128,7 @@ Public Class frmTheDayPrt
                         End If
                         ' The type label is written only on the first row of each chart/date/type
                         ' run.
-                        If ChartOld & YmdOld & UpOld <> DB_CurrRecord.Chart & DB_CurrRecord.Ymd & DB_CurrRecord.Gubun Then
+                        If ChartOld & YmdOld & GubunOld <> DB_CurrRecord.Chart & DB_CurrRecord.Ymd & DB_CurrRecord.Gubun Then
                             If DB_CurrRecord.Gubun = "1" Then
                                 .Cells(chLine, 2).Value = "※ 입금 ※"
                             ElseIf DB_CurrRecord.Gubun = "2" Then
@@ -154,26 +154,26 @@ Public Class frmTheDayPrt
 
                         ChartOld = DB_CurrRecord.Chart
                         YmdOld = DB_CurrRecord.Ymd
-                        UpOld = DB_CurrRecord.Gubun
+                        GubunOld = DB_CurrRecord.Gubun
 
                         chLine += 1
-                        DayCount += 1
+                        ReadCount += 1
                         DayKumak += DB_CurrRecord.Kumak
                         BunKumak += DB_CurrRecord.Kumak
                         TongKumak += DB_CurrRecord.Kumak
-                        ' DayCount was just incremented, so it equals RowsCount on the last row
+                        ' ReadCount was just incremented, so it equals RowsCount on the last row
                         ' and is otherwise the index of the next row. That next row is peeked to
                         ' decide whether the current day or patient group ends here.
-                        If DayCount = RowsCount Then
+                        If ReadCount = RowsCount Then
                             Prt_Line_Gagye("일계", 6, "☞일계==>", DayKumak, "f", Color.Green, FarPoint.Win.Spread.CellHorizontalAlignment.Right)
                             Prt_Line_Gagye("환자계", 1, "☞환자계==========================================================>", BunKumak, "b", ColorTranslator.FromOle(RGB(254, 216, 214)), FarPoint.Win.Spread.CellHorizontalAlignment.Left)
                             DayKumak = 0
                             BunKumak = 0
 
-                        ElseIf ChartOld <> CStr(Rs_S.Rows(DayCount).Item("gcj_chart") & "") Or YmdOld <> CStr(Rs_S.Rows(DayCount).Item("gcj_ymd") & "") Then
+                        ElseIf ChartOld <> CStr(Rs_S.Rows(ReadCount).Item("gcj_chart") & "") Or YmdOld <> CStr(Rs_S.Rows(ReadCount).Item("gcj_ymd") & "") Then
                             Prt_Line_Gagye("일계", 6, "☞일계==>", DayKumak, "f", Color.Green, FarPoint.Win.Spread.CellHorizontalAlignment.Right)
                             DayKumak = 0
-                            If ChartOld <> CStr(Rs_S.Rows(DayCount).Item("gcj_chart") & "") Then
+                            If ChartOld <> CStr(Rs_S.Rows(ReadCount).Item("gcj_chart") & "") Then
                                 Prt_Line_Gagye("환자계", 1, "☞환자계==========================================================>", BunKumak, "b", ColorTranslator.FromOle(RGB(254, 216, 214)), FarPoint.Win.Spread.CellHorizontalAlignment.Left)
                                 BunKumak = 0
                             End If
@@ -199,21 +199,21 @@ Public Class frmTheDayPrt
 
     Private Sub Print(Optional Preview As Boolean = False, Optional ShowPrtDialog As Boolean = False)
         Dim chGamsic As String
-        Dim chDate_Regit As String = ""
-        Dim chRCol() As Integer
+        Dim chSubTitle As String = ""
+        Dim chPrtWidth() As Integer
 
         PrtWidth(sprDD) = True
 
         ' These print widths replace the on-screen widths, which stay changed after printing.
-        chRCol = {20, 100, 70, 70, 200, 35, 80, 120}
-        For ii = 0 To UBound(chRCol)
-            sprDD.Sheets(0).SetColumnWidth(ii, chRCol(ii))
+        chPrtWidth = {20, 100, 70, 70, 200, 35, 80, 120}
+        For ii = 0 To UBound(chPrtWidth)
+            sprDD.Sheets(0).SetColumnWidth(ii, chPrtWidth(ii))
         Next
 
         chGamsic = "< 간 식 비 코 드 출 력 >"
-        chDate_Regit = Format(dtiSymd.Value, "yyyy년 MM월 dd일") & " ~ " & Format(dtiEymd.Value, "yyyy년 MM월 dd일")
+        chSubTitle = Format(dtiSymd.Value, "yyyy년 MM월 dd일") & " ~ " & Format(dtiEymd.Value, "yyyy년 MM월 dd일")
 
-        PrtSet(sprDD, chGamsic, chDate_Regit, "", "40,40,50,50,1.0,P", dtiYmd.Text, ShowPrtDialog, Preview, False)
+        PrtSet(sprDD, chGamsic, chSubTitle, "", "40,40,50,50,1.0,P", dtiYmd.Text, ShowPrtDialog, Preview, False)
     End Sub
 
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrtSet.Click, cmdPrint.Click, cmdPreview.Click, cmdExel.Click
