@@ -252,7 +252,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Private Function EntryFor(item As BaseItem) As Control
-            Dim lines = Math.Max(1, item.Text.Split(ChrW(10)).Length)
+            Dim lines = Math.Max(1, item.Text.Split(ControlChars.Lf).Length)
             Dim height = lines * (Font.Height + 2) + 6
             Dim cb = TryCast(item, CheckBoxItem)
             If cb IsNot Nothing Then

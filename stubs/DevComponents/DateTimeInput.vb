@@ -241,8 +241,7 @@ Namespace DevComponents.Editors.DateTimeAdv
                     If _box.ReadOnly Then Exit Select
                     Commit()
                     Dim baseDate = If(IsEmpty, Date.Today, _value)
-                    Dim stepped = baseDate.AddDays(If(e.KeyCode = Keys.Up, 1, -1))
-                    Value = stepped
+                    Value = baseDate.AddDays(If(e.KeyCode = Keys.Up, 1, -1))
                     e.Handled = True
             End Select
             OnKeyDown(e)

@@ -125,7 +125,7 @@ Namespace DevComponents.DotNetBar.Controls
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
-            If PreventEnterBeep AndAlso e.KeyChar = ChrW(13) AndAlso Not Multiline Then e.Handled = True
+            If PreventEnterBeep AndAlso e.KeyChar = ControlChars.Cr AndAlso Not Multiline Then e.Handled = True
         End Sub
 
         Private ReadOnly Property ShowsWatermark As Boolean

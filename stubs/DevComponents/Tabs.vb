@@ -114,7 +114,7 @@ Namespace DevComponents.DotNetBar
             For Each it In Tabs.OfType(Of SuperTabItem)()
                 If it.AttachedControl Is page Then Return it
             Next
-            Return TryCast(TryCast(page, SuperTabControlPanel)?.TabItem, SuperTabItem)
+            Return TryCast(page, SuperTabControlPanel)?.TabItem
         End Function
 
         ''' <summary>Puts the pages in the order of Tabs (pages of no tab keep their place after them).</summary>

@@ -147,9 +147,9 @@ Namespace FarPoint.Win.Spread
             Dim total As Double = 0
             For r = Math.Min(a.Y, b.Y) To Math.Max(a.Y, b.Y)
                 For c = Math.Min(a.X, b.X) To Math.Max(a.X, b.X)
-                    Dim dd = sheet.Area.Peek(r, c)
-                    If dd Is Nothing Then Continue For
-                    Dim v = If(dd.Formula IsNot Nothing, Evaluate(sheet, dd.Formula), dd.Value)
+                    Dim data = sheet.Area.Peek(r, c)
+                    If data Is Nothing Then Continue For
+                    Dim v = If(data.Formula IsNot Nothing, Evaluate(sheet, data.Formula), data.Value)
                     If v IsNot Nothing AndAlso IsNumeric(v) Then total += CDbl(v)
                 Next
             Next

@@ -1202,8 +1202,7 @@ Namespace FarPoint.Win.Spread
                     Dim t = Area.GetText(row, c)
                     If t = "" Then Continue For
                     Dim f = If(Area.EffFont(row, c), If(Owner IsNot Nothing, Owner.Font, Control.DefaultFont))
-                    Dim sz = g.MeasureString(t, f, Math.Max(1, CInt(Columns(c).Width) - 4))
-                    h = Math.Max(h, sz.Height + 4)
+                    h = Math.Max(h, g.MeasureString(t, f, Math.Max(1, CInt(Columns(c).Width) - 4)).Height + 4)
                 Next
             End Using
             Return h

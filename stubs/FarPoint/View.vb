@@ -3,7 +3,6 @@
 Namespace FarPoint.Win.Spread
 
     Partial Public Class FpSpread
-        Private Const TabH As Integer = 20
         Private WithEvents VBar As New VScrollBar
         Private WithEvents HBar As New HScrollBar
         Private WithEvents EditBox As New TextBox With {.BorderStyle = BorderStyle.None, .Visible = False}
@@ -754,7 +753,7 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         ''' <summary>True when some handler took the Enter key (a DialogKey handler owns Enter once attached).</summary>
-        Private Function DialogKeyHandled() As Boolean
+        Private Function HasDialogKeyHandler() As Boolean
             Return DialogKeyEvent IsNot Nothing
         End Function
 
@@ -797,7 +796,7 @@ Namespace FarPoint.Win.Spread
                 Dim before = ActiveType()
                 RaiseEvent DialogKey(Me, de)
                 OpenNewCombo(before)
-                If Not de.Handled AndAlso Sh Is s AndAlso Not DialogKeyHandled() Then
+                If Not de.Handled AndAlso Sh Is s AndAlso Not HasDialogKeyHandler() Then
                     If code = Keys.Enter Then MoveActive(1, 0)
                     If code = Keys.Tab Then MoveActive(0, If((keyData And Keys.Shift) = Keys.Shift, -1, 1))
                 End If
@@ -910,8 +909,7 @@ Namespace FarPoint.Win.Spread
             rect.Intersect(cr)
             If rect.IsEmpty Then rect = New Rectangle(-1000, -1000, 10, 10)
             If Editor Is EditBox Then
-                Dim fh = EditBox.PreferredHeight
-                Dim h = If(EditBox.Multiline, rect.Height - 2, Math.Min(rect.Height - 2, fh))
+                Dim h = If(EditBox.Multiline, rect.Height - 2, Math.Min(rect.Height - 2, EditBox.PreferredHeight))
                 EditBox.SetBounds(rect.X + 2, rect.Y + Math.Max(1, (rect.Height - h) \ 2), Math.Max(4, rect.Width - 4), Math.Max(4, h))
             Else
                 EditCombo.SetBounds(rect.X, rect.Y, rect.Width, rect.Height)
