@@ -104,6 +104,18 @@ Public Class MainFormTests
         Return String.Join("|", Enumerable.Range(0, 5).Select(Function(c) Cell(F.EntrySheet, Row, c)))
     End Function
 
+    ''' <summary>Turns the completed-patient check on, with Chart completed ("U") from 12-01.</summary>
+    Private Shared Sub CompletedCheckOn(Chart As String)
+        Exec("INSERT INTO pel_setting (setting_key, setting_value) VALUES ('간식비.완료환자체크', 'Y') ON DUPLICATE KEY UPDATE setting_value = 'Y'")
+        Exec("INSERT INTO pel_pstatus (ps_chart, ps_kind, ps_symd, ps_flag) VALUES ('" & Chart & "', '1', '20261201', 'U')")
+        BaseListR.Load()
+    End Sub
+
+    Private Shared Sub CompletedCheckOff()
+        Exec("DELETE FROM pel_setting WHERE setting_key = '간식비.완료환자체크'")
+        BaseListR.Load()
+    End Sub
+
     Private Sub OpenChart(Row As Integer)
         Click(F.sprData, Row, 3, Twice:=True)
     End Sub
@@ -238,8 +250,6 @@ Public Class MainFormTests
         Assert.Equal("00000002|이영희|F/81", F.txtChart.Text & "|" & F.txtSuName.Text & "|" & F.txtSexAge.Text)
 
         ' A completed patient: "U" opens but takes no new deposit, "N" does not open; each says why.
-        Exec("INSERT INTO pel_setting (setting_key, setting_value) VALUES ('간식비.완료환자체크', 'Y') ON DUPLICATE KEY UPDATE setting_value = 'Y'")
-        Exec("INSERT INTO pel_pstatus (ps_chart, ps_kind, ps_symd, ps_flag) VALUES ('00000001', '1', '20261201', 'U')")
         Dim Deposit As Boolean = False
         Dim Closer As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler Closer.Tick, Sub()
@@ -249,7 +259,7 @@ Public Class MainFormTests
                                     Next
                                 End Sub
         Try
-            BaseListR.Load()
+            CompletedCheckOn("00000001")
             OpenChart(0)
             Assert.Equal("00000001", F.txtChart.Text)
             Dim Said = Messages.Count
@@ -264,8 +274,7 @@ Public Class MainFormTests
             Assert.Equal(Said + 2, Messages.Count)
         Finally
             Closer.Dispose()
-            Exec("DELETE FROM pel_setting WHERE setting_key = '간식비.완료환자체크'")
-            BaseListR.Load()
+            CompletedCheckOff()
         End Try
     End Sub
 
@@ -384,10 +393,8 @@ Public Class MainFormTests
         Assert.Equal(Color.Blue, F.sprData.Sheets(0).Rows(0).ForeColor)
         Assert.Equal("00000002", F.txtChart.Text)
         ' A completed patient ("U") is not saved through 다음 either, and the message says why.
-        Exec("INSERT INTO pel_setting (setting_key, setting_value) VALUES ('간식비.완료환자체크', 'Y') ON DUPLICATE KEY UPDATE setting_value = 'Y'")
-        Exec("INSERT INTO pel_pstatus (ps_chart, ps_kind, ps_symd, ps_flag) VALUES ('00000002', '1', '20261201', 'U')")
         Try
-            BaseListR.Load()
+            CompletedCheckOn("00000002")
             Type(F.EntrySheet, 0, 0, "2")
             Dim Said = Messages.Count
             F.cmdNext.PerformClick()
@@ -395,8 +402,7 @@ Public Class MainFormTests
             Assert.Equal("0", Scalar("SELECT COUNT(*) FROM gcj WHERE gcj_chart = '00000002' AND gcj_ymd = '20261214'"))
             Assert.Equal(Said + 1, Messages.Count)
         Finally
-            Exec("DELETE FROM pel_setting WHERE setting_key = '간식비.완료환자체크'")
-            BaseListR.Load()
+            CompletedCheckOff()
         End Try
     End Sub
 
