@@ -12,8 +12,7 @@ Public Class SnackFeeDepositForm
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub frm간식비입금_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Dim MainForm As New frmFENBETRAMain
-        MainForm.CSumCheck()
+        TryCast(Owner, frmFENBETRAMain)?.CSumCheck()
     End Sub
     Private Sub frm간식비입금_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Trim(txtChart.Text) = "" Then

@@ -343,11 +343,11 @@ Public Class frmDaysPrt
                 If Not BsCodeList.TryGetValue(gcjData.Chart, gcjData.mBsCode) Then
                     gcjData.mBsCode = pelnodexModCommon.clsIt.GetBsCode(gcjData.Chart, Symd, "")
 
-                    BsCodeList.Add(gcjData.Chart, gcjData.mBsCode)
-
                     If Trim(gcjData.mBsCode) <> "" Then
                         gcjData.mBsCode = pelnodexModCommon.clsIt.GetBsCodeStr(gcjData.mBsCode)
                     End If
+
+                    BsCodeList.Add(gcjData.Chart, gcjData.mBsCode)
                 End If
 
                 If KumakWardList IsNot Nothing Then

@@ -15,7 +15,7 @@ Partial Public Class frmFENBETRAMain
     Inherits DevComponents.DotNetBar.OfficeForm
 
     Private Sub SprData_DblClick(Chart As String, Ibymd As String)
-        dim ForeJangoGesanValue as single 
+        dim ForeJangoGesanValue as Double 
         dim gsmR as gsmRecord = new gsmRecord with {
                 .Ymd = format(dtiYmd.Value, "yyyyMMdd")
             } 
@@ -224,7 +224,7 @@ Partial Public Class frmFENBETRAMain
         SqlText &= " ORDER BY gcj_ymd DESC , gcj_dup DESC "
 
         dim dt1 as DataTable = My_SELECT(myCon, SqlText, WSREC.DBDir)
-        dim i as integer = 0, ikumak as single
+        dim i as integer = 0, ikumak as Double
         If dt1.rows.count > 0 And trim(Chart) <> "" Then
             With IbKumSheet.ActiveSheet 
                 For Each dr as DataRow in dt1.Rows

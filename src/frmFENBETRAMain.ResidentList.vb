@@ -136,8 +136,7 @@ Partial Public Class frmFENBETRAMain
                         .RowCount = 0
                         If tmpTable.Rows.Count = 0 Then
                             tmpTable = Nothing
-                            ' Exiting here skips the final assignment, so False is returned only
-                            ' when the query finds no rows.
+                            ' False is returned when the query finds no rows or an error is caught.
                             SprDataQuery = False
                             Exit Function
                         End If
@@ -402,9 +401,8 @@ Partial Public Class frmFENBETRAMain
             tmpTable = Nothing
             ' Errors are logged, not rethrown, so the sheet may be left partly filled.
             ErrLog2("SprData화면 구성 관련 - " & err.Message, True)
+            SprDataQuery = False
         End Try
-
-        SprDataQuery = Nothing
     End Function
 
     '수납이 있는지 검사

@@ -302,7 +302,7 @@ Partial Public Class frmFENBETRAMain
             ' Opens the dialog up and to the left of the mouse pointer.
             .Location = New Point(MousePosition.X - 300, MousePosition.Y - 420)
             .FirstSetting(txtChart.Text, GcjR.Ymd, txtSuName.Text, GcjR.InGubun, GcjR.Dup, GcjR.Kwange, GcjR.bohoja, GcjR.SunapGubun, GcjR.Kumak, Comment)
-            If Not .IsDisposed Then .ShowDialog()
+            If Not .IsDisposed Then .ShowDialog(Me)
             .Dispose()
 
             ' After the dialog closes, the patient, calendar and list are reloaded so the new

@@ -105,7 +105,7 @@ Public Class frmPatientPrt
         sprDD.Focus()
     End Sub
 
-    Private Sub YmdSum(ByVal CodeGubun As String, ByRef Kumak As Single)
+    Private Sub YmdSum(ByVal CodeGubun As String, ByRef Kumak As Double)
 
         Dim strSymd As String
         Dim strEymd As String

@@ -207,12 +207,12 @@ Module modFENBETRA
         ConvCheck = (DQ.rows.count = 0)
         BQ = " SELECT 1 FROM gcjm LIMIT 1"
         DQ = My_SELECT(myCon, BQ, WSREC.DBDir)
-        ConvCheck = (DQ.rows.count <> 0)
+        ConvCheck = ConvCheck And (DQ.rows.count <> 0)
     End Function
 
     Public Sub DllReg()
-        Shell("regsvr32.exe /s " & BasePath & "\prjeXec.dll", AppWinStyle.NormalFocus, False)
-        CreateObject("prjeXec.clseXec").exec(BasePath & "\prjAutoReg.exe N prjGansik.exe")
+        Shell("regsvr32.exe /s """ & BasePath & "\prjeXec.dll""", AppWinStyle.NormalFocus, False)
+        CreateObject("prjeXec.clseXec").exec("""" & BasePath & "\prjAutoReg.exe"" N prjGansik.exe")
     End Sub
 
 

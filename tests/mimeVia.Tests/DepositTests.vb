@@ -86,9 +86,10 @@ Public Class DepositTests
 
     <Fact>
     Public Sub J14_NewDepositSavesLineAndHeaderAndShowsInList()
-        Dim Shown As String() = Nothing
+        Dim Shown As String() = Nothing, BalanceAtClose As String = Nothing
         NewDeposit(Sub(d)
                        Shown = {d.txtDup.Text, d.txtChart.Text, d.txtSuName.Text, d.cmbGubun.Text, d.txtCheroriUser.Text}
+                       AddHandler d.FormClosed, Sub() BalanceAtClose = Main.txtCsum.Text
                        d.cmbGubun.SelectedIndex = 1
                        d.cmbKwange.SelectedIndex = 2
                        d.txtBohoja.Text = "김아들"
@@ -97,6 +98,8 @@ Public Class DepositTests
                        d.cmdSave.PerformClick()
                    End Sub)
         Assert.Equal({"00001", "00000001", "김철수", "01 간식", "관리자"}, Shown)
+        ' Closing the dialog refreshes the open main form's current balance.
+        Assert.Equal("30,000", BalanceAtClose)
         Assert.Equal("1:1:30000:02:03:김아들:3:0", Lines())
         Assert.Equal("1:20260101:101010101:김철수:0", Header())
         Assert.Equal({"00001", "02 음료", "30,000", "김아들"}, Enumerable.Range(1, 4).Select(Function(c) Main.IbKumSheet.ActiveSheet.Cells(0, c).Text))

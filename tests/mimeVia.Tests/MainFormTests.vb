@@ -172,6 +172,8 @@ Public Class MainFormTests
             Assert.Equal(ColorTranslator.FromOle(&H99D687), .Rows(2).BackColor)
             Assert.NotEqual(ColorTranslator.FromOle(&H99D687), .Rows(1).BackColor)
         End With
+        ' A load that finds rows says so.
+        Assert.Equal(True, F.SprDataQuery("", "", 0, ""))
         ' Header click sorts; a second click reverses.
         Click(F.sprData, -1, 2)
         Click(F.sprData, -1, 2)
@@ -230,6 +232,11 @@ Public Class MainFormTests
         Assert.Equal("2026-12-01|50,000", Cell(F.IbKumSheet, 1, 0) & "|" & Cell(F.IbKumSheet, 1, 3))
         ' 전잔고 50,000 - 2,200; 당일계 500; 현재잔고 47,800 + 10,000 - 500.
         Assert.Equal("47,800|500|57,300|60,000", String.Join("|", F.txtFjango.Text, F.txtDsum.Text, F.txtCsum.Text, F.txtAllSum.Text))
+        ' Totals past 16,777,216 are shown to the unit (a deposit of 16,777,217 on 12-02).
+        Exec("INSERT INTO gcj (gcj_chart, gcj_ibymd, gcj_gubun, gcj_ymd, gcj_num, gcj_dup, gcj_kumak, gcj_ingubun, gcj_sunapgubun, gcj_indate) VALUES " &
+             "('00000001', '20260101', '1', '20261202', '1', 1, 16777217, '01', '1', '20261202090000')")
+        OpenChart(0)
+        Assert.Equal("16,825,017|16,837,217", F.txtFjango.Text & "|" & F.txtAllSum.Text)
 
         ' Through the search dialog (double click on the chart box): pick 이영희.
         Dim Picker As New Timer With {.Interval = 200, .Enabled = True}

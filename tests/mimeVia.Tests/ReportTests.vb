@@ -126,6 +126,11 @@ Public Class ReportTests
         f.cmdOK.PerformClick()
         Assert.Equal(Listed, s.RowCount)
         Assert.Equal("68,800", Cells(s, -1)(9))
+        ' A deposit of 16,777,217 on the 11th is counted to the unit in the balance.
+        Exec("INSERT INTO gcj (gcj_chart, gcj_ibymd, gcj_gubun, gcj_ymd, gcj_num, gcj_dup, gcj_kumak, gcj_ingubun, gcj_sunapgubun, gcj_indate) VALUES " &
+             "('00000001', '20260101', '1', '20261211', '1', 9, 16777217, '01', '1', '20261211090000')")
+        f.cmdOK.PerformClick()
+        Assert.Equal("16,846,017", Cells(s, -1)(9))
     End Sub
 
     <Fact>

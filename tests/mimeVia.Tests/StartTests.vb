@@ -81,6 +81,8 @@ Public Class StartTests
         Exec("INSERT INTO gcj (gcj_chart, gcj_ibymd, gcj_gubun, gcj_ymd, gcj_dup, gcj_num, gcj_indate) VALUES " &
              String.Join(",", Enumerable.Range(1, 10).Select(Function(n) $"('{10 + n:00000000}', '20260101', '2', '20260306', 1, '{n}', '20260306090000')")) &
              ", ('00000003', '20260101', '2', '20260306', 1, '', '')")
+        ' A header row already in gcjm does not stop the conversion.
+        Exec("INSERT INTO gcjm (gcjm_ymd, gcjm_gubun, gcjm_num, gcjm_chart) VALUES ('20260301', '2', '1', '00000001')")
         Assert.True(Start("admin"))
         Assert.Equal("11", Scalar("SELECT gcj_num FROM gcj WHERE gcj_chart = '00000003'"))
     End Sub
